@@ -1,0 +1,71 @@
+Partial Class frmMicrowave
+    Inherits FormBase
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    Public WithEvents txtMargin As System.Windows.Forms.TextBox
+    Public WithEvents txtSignal_Level As System.Windows.Forms.TextBox
+    Public WithEvents txtFreeSpaceLoss As System.Windows.Forms.TextBox
+    Public WithEvents lblHead_37 As System.Windows.Forms.Label
+    Public WithEvents lblHead_36 As System.Windows.Forms.Label
+    Public WithEvents lblHead_42 As System.Windows.Forms.Label
+    Public WithEvents lblHead_43 As System.Windows.Forms.Label
+    Public WithEvents lblHead_52 As System.Windows.Forms.Label
+    Public WithEvents lblHead_53 As System.Windows.Forms.Label
+    Public WithEvents lblHead_41 As System.Windows.Forms.Label
+    Public WithEvents lblHead_40 As System.Windows.Forms.Label
+    Public WithEvents lblHead_44 As System.Windows.Forms.Label
+    Public WithEvents lblHead_45 As System.Windows.Forms.Label
+    Public WithEvents lblHead_50 As System.Windows.Forms.Label
+    Public WithEvents lblHead_56 As System.Windows.Forms.Label
+    Public WithEvents lblHead_55 As System.Windows.Forms.Label
+    Public WithEvents lblHead_54 As System.Windows.Forms.Label
+    Public WithEvents lblHead_46 As System.Windows.Forms.Label
+    Public WithEvents lblHead_47 As System.Windows.Forms.Label
+    Public WithEvents lblPathNo As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents optType_1 As System.Windows.Forms.RadioButton
+    Public WithEvents optType_0 As System.Windows.Forms.RadioButton
+    Public WithEvents optType_2 As System.Windows.Forms.RadioButton
+    Public WithEvents optAria_2 As System.Windows.Forms.RadioButton
+    Public WithEvents optAria_0 As System.Windows.Forms.RadioButton
+    Public WithEvents optAria_1 As System.Windows.Forms.RadioButton
+    Public WithEvents optSize_2 As System.Windows.Forms.RadioButton
+    Public WithEvents optSize_0 As System.Windows.Forms.RadioButton
+    Public WithEvents optSize_1 As System.Windows.Forms.RadioButton
+    Public WithEvents txtSiteA_0 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteB_0 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteB_2 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteA_2 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteB_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteA_1 As System.Windows.Forms.TextBox
+    Public WithEvents cmbSiteB_1 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSiteB_0 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSiteA_1 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSiteA_0 As System.Windows.Forms.ComboBox
+    Public WithEvents txtSiteA_4 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteB_4 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteA_3 As System.Windows.Forms.TextBox
+    Public WithEvents txtSiteB_3 As System.Windows.Forms.TextBox
+    Public WithEvents txtSec_4 As System.Windows.Forms.TextBox
+    Public WithEvents txtOutage_0 As System.Windows.Forms.TextBox
+    Public WithEvents txtOutage_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtSec_0 As System.Windows.Forms.TextBox
+    Public WithEvents txtSec_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtSec_3 As System.Windows.Forms.TextBox
+    Public WithEvents txtSec_2 As System.Windows.Forms.TextBox
+    Public WithEvents txtOutage_3 As System.Windows.Forms.TextBox
+    Public WithEvents txtOutage_2 As System.Windows.Forms.TextBox
+    Public WithEvents txtStation_0 As System.Windows.Forms.TextBox
+    Public WithEvents txtStation_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtLatitude_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtLatitude_4 As System.Windows.Forms.TextBox
+    Public WithEvents txtLongitude_0 As System.Windows.Forms.TextBox
+    Public WithEvents txtLongitude_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtLongitude_4 As System.Windows.Forms.TextBox
+    Public WithEvents txtLongitude_3 As System.Windows.Forms.TextBox
+    Public WithEvents cmbLatitude_1 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbLongitude_1 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbLatitude_0 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbLongitude_0 As System.Windows.Forms.ComboBox
+#End Region
+End Class
