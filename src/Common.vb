@@ -12,12 +12,8 @@ Imports System.IO
 ''' </summary>
 Public Class Common
 
-    ''' <summary>
-    ''' The ANSI entry points are used, so section, key and value text pass through the system code
-    ''' page.
-    ''' </summary>
-    Private Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    Private Declare Function GetPrivateProfileString Lib "KERNEL32.DLL" Alias "GetPrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+    ' GetPrivateProfileString and WritePrivateProfileString are KERNEL32's INI calls; here the
+    ' stand-in of stubs/Kernel32Ini serves them, since a Windows DLL can't be loaded.
 
     Private Sub New()
     End Sub
@@ -296,7 +292,7 @@ Public Class Common
 					ByVal strInputText As String, _
 					ByRef dblMin As Double, _
 					ByRef dblMax As Double, _
-					ByRef intDecimalFigure As Short) As Integer
+					Optional ByRef intDecimalFigure As Short = 0) As Integer
 
 		Dim strDecimalMark As String
 
