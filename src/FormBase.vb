@@ -39,7 +39,6 @@ Public Class FormBase
         If System.IO.File.Exists(strIconFilePath) = True Then
             objIcon = New System.Drawing.Icon(strIconFilePath)
             Me.Icon = objIcon
-            objIcon.Dispose()
             ChangeFormIcon = True
         End If
     End Function
