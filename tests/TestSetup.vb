@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Collections.Generic
 
 ''' <summary>
 ''' Starts the program's shared state as ZenteviaCommon.Main does, without its message loop, and
@@ -64,3 +65,37 @@ Public Module TestSetup
         Throw New InvalidOperationException(objCombo.Name & " has no item " & strText)
     End Sub
 End Module
+
+''' <summary>
+''' Answers the program's message boxes in turn, as a user presses their buttons, and keeps their
+''' texts. Dispose it when the answered step is done.
+''' </summary>
+Public Class MessageBoxAnswers
+    Implements IDisposable
+
+    Private ReadOnly fobjAnswers As New Queue(Of DialogResult)
+    Private WithEvents fobjTimer As New Timer With {.Interval = 50}
+    Public ReadOnly Texts As New List(Of String)
+
+    Public Sub New(ParamArray answers() As DialogResult)
+        For Each answer As DialogResult In answers
+            fobjAnswers.Enqueue(answer)
+        Next
+        fobjTimer.Start()
+    End Sub
+
+    Private Sub fobjTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles fobjTimer.Tick
+        For Each objForm As Form In Application.OpenForms
+            If objForm.GetType().Name = "MessageBoxForm" AndAlso objForm.Visible AndAlso objForm.DialogResult = DialogResult.None Then
+                Dim objText As FieldInfo = objForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Texts.Add(If(objText Is Nothing, objForm.Text, CStr(objText.GetValue(objForm))))
+                objForm.DialogResult = If(fobjAnswers.Count > 0, fobjAnswers.Dequeue(), DialogResult.Cancel)
+                Return
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        fobjTimer.Dispose()
+    End Sub
+End Class
