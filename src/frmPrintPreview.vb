@@ -1665,7 +1665,7 @@ Public Class frmPrintPreview
                     strKey2 = strKey2 & "'" & EscapeSql(.txtOutage_4R.Text) & "'"
                 Else
 
-                    strKey2 = strKey2
+                    strKey2 = strKey2 & "NULL"
                 End If
             End With
             '*** 1.00A 2003.08.27 CHG E N D ***

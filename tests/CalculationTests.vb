@@ -40,28 +40,34 @@ Public Class CalculationTests
         End With
     End Sub
 
-    Public Shared Sub Dump(frm As frmMicrowave)
-        With frm
-            Console.WriteLine(String.Join(" | ", .txtLength.Text, .optLatitude_0.Checked, .txtFreeSpaceLoss.Text, .txtSignal_Level.Text, .txtMargin.Text, .txtTX.Text, .txtRX.Text, .txtSiteA_3.Text, .txtIntensity.Text, .txtCrossPol.Text, .txtXPIC.Text,
-                .txtOutage_0.Text, .txtSec_0.Text, .txtOutage_1.Text, .txtSec_1.Text, .txtOutage_2.Text, .txtSec_2.Text, .txtOutage_3.Text, .txtSec_3.Text, .txtOutage_4.Text, .txtSec_4.Text, .txtOutage_4R.Text, .lblHead_Nine.Text))
-        End With
-    End Sub
-
     <Fact>
-    Public Sub CcdpLink()
+    Public Sub CcdpLink_AddsCrossPolarOutage()
         Dim frm As frmMicrowave = OpenMainWindow(Nothing)
         FillLink(frm, "28MHz CCDP")
         frm.optCrossPol_0.Checked = True
         frm.tabMain.SelectedIndex = 0
         frm.tabMain.SelectedIndex = 4
-        Dump(frm)
+        Assert.Equal("20", frm.txtXPIC.Text)
+        Assert.Equal("35", frm.txtCrossPol.Text)
+        Assert.Equal("0.00016053", frm.txtOutage_0.Text)
+        Assert.Equal("0.00001009", frm.txtOutage_2.Text)
+        Assert.Equal("4 Nines", frm.lblHead_Nine.Text)
     End Sub
 
     <Fact>
     Public Sub PlainLink_GivesLengthLossMarginAndOutage()
         Dim frm As frmMicrowave = OpenMainWindow(Nothing)
         FillLink(frm, "14MHz")
-        Dump(frm)
-        Assert.NotEqual("", frm.txtOutage_0.Text)
+        Assert.Equal("17.69", frm.txtLength.Text)
+        Assert.True(frm.optLatitude_0.Checked)
+        Assert.Equal("135", frm.txtFreeSpaceLoss.Text)
+        Assert.Equal("36.9", frm.txtSiteA_3.Text)
+        Assert.Equal("-38.7", frm.txtSignal_Level.Text)
+        Assert.Equal("42.3", frm.txtMargin.Text)
+        Assert.Equal("0.00004013", frm.txtOutage_0.Text)
+        Assert.Equal("104", frm.txtSec_0.Text)
+        Assert.Equal("0.00000791", frm.txtOutage_1.Text)
+        Assert.Equal("99.99920889", frm.txtOutage_4R.Text)
+        Assert.Equal("5 Nines", frm.lblHead_Nine.Text)
     End Sub
 End Class

@@ -32,15 +32,15 @@ Public Class SaveTests
     <Fact>
     Public Sub SaveTwoStationPairs_ThenUpdateThePathShown()
         Dim frm As frmMicrowave = OpenMainWindow(Nothing)
-        ZenteviaCommon.ProstrProjectFile = NewProjectFile()
+        Dim strFile As String = Path.Combine(Common.GetAppPath(), "PROJECT DATA", Guid.NewGuid().ToString("N"))
         frm.txtProjectName.Text = "Coast"
         frm.txtStation_0.Text = "ALPHA" : frm.txtStation_1.Text = "BRAVO"
         Pick(frm.cmbSeries, "iZENTEVIA")
-        Using answers As New MessageBoxAnswers(DialogResult.Yes)
+        Using answers As New MessageBoxAnswers(DialogResult.Yes, strFile)
             frm.cmdButton_3.PerformClick()
-            Application.DoEvents()
             Assert.Contains("ALPHA", answers.Texts(0))
         End Using
+        Assert.Equal(strFile & ".NPC", ZenteviaCommon.ProstrProjectFile)
         frm.txtStation_0.Text = "CHARLIE" : frm.txtStation_1.Text = "DELTA"
         Using answers As New MessageBoxAnswers(DialogResult.Yes)
             frm.cmdButton_3.PerformClick()

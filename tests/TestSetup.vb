@@ -24,10 +24,10 @@ Public Module TestSetup
             objWelcome.rdoFile2.Checked = True
             objWelcome.btnOK.PerformClick()
         Else
-            ' The open dialog's answer, as FileOpenDlg would return it.
-            ZenteviaCommon.ProstrProjectFile = strProjectFile
-            CallPrivate(objWelcome, "CheckProjectFiles", strProjectFile)
-            CallPrivate(objWelcome, "OpenFormMicrowava")
+            objWelcome.rdoFile1.Checked = True
+            Using answers As New MessageBoxAnswers(strProjectFile)
+                objWelcome.btnOK.PerformClick()
+            End Using
         End If
         Application.DoEvents()
         For Each objForm As Form In Application.OpenForms
@@ -67,29 +67,47 @@ Public Module TestSetup
 End Module
 
 ''' <summary>
-''' Answers the program's message boxes in turn, as a user presses their buttons, and keeps their
-''' texts. Dispose it when the answered step is done.
+''' Answers the program's message boxes and file dialogs in turn, as a user does: a DialogResult
+''' presses that button of a message box, a String types that file name into an open or save
+''' dialog and presses its Open or Save button. Message texts are kept. Dispose it when the
+''' answered step is done.
 ''' </summary>
 Public Class MessageBoxAnswers
     Implements IDisposable
 
-    Private ReadOnly fobjAnswers As New Queue(Of DialogResult)
+    Private ReadOnly fobjAnswers As New Queue(Of Object)
     Private WithEvents fobjTimer As New Timer With {.Interval = 50}
     Public ReadOnly Texts As New List(Of String)
 
-    Public Sub New(ParamArray answers() As DialogResult)
-        For Each answer As DialogResult In answers
+    Public Sub New(ParamArray answers() As Object)
+        For Each answer As Object In answers
             fobjAnswers.Enqueue(answer)
         Next
         fobjTimer.Start()
     End Sub
 
+    Private Shared Function Descendants(ByVal objParent As Control) As IEnumerable(Of Control)
+        Dim result As New List(Of Control)
+        For Each objChild As Control In objParent.Controls
+            result.Add(objChild)
+            result.AddRange(Descendants(objChild))
+        Next
+        Return result
+    End Function
+
     Private Sub fobjTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles fobjTimer.Tick
         For Each objForm As Form In Application.OpenForms
-            If objForm.GetType().Name = "MessageBoxForm" AndAlso objForm.Visible AndAlso objForm.DialogResult = DialogResult.None Then
+            If Not objForm.Visible OrElse objForm.DialogResult <> DialogResult.None Then Continue For
+            If objForm.GetType().Name = "MessageBoxForm" Then
                 Dim objText As FieldInfo = objForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Texts.Add(If(objText Is Nothing, objForm.Text, CStr(objText.GetValue(objForm))))
-                objForm.DialogResult = If(fobjAnswers.Count > 0, fobjAnswers.Dequeue(), DialogResult.Cancel)
+                objForm.DialogResult = If(fobjAnswers.Count > 0 AndAlso TypeOf fobjAnswers.Peek() Is DialogResult, CType(fobjAnswers.Dequeue(), DialogResult), DialogResult.Cancel)
+                Return
+            ElseIf objForm.GetType().Name = "DialogForm" Then
+                Dim controls As IEnumerable(Of Control) = Descendants(objForm)
+                Dim objName As ComboBox = controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                objName.Text = CStr(fobjAnswers.Dequeue())
+                controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                 Return
             End If
         Next

@@ -367,8 +367,8 @@ Namespace DAO
     Public Module JetSql
         Private fblnRegistered As Boolean
 
-        ''' <summary>Jet's ISNULL(x): True (-1) when x is Null.</summary>
-        <SqliteFunction(Name:="ISNULL", Arguments:=1, FuncType:=FunctionType.Scalar)>
+        ''' <summary>Jet's ISNULL(x), which SQLite reads as an operator: True (-1) when x is Null.</summary>
+        <SqliteFunction(Name:="JET_ISNULL", Arguments:=1, FuncType:=FunctionType.Scalar)>
         Public Class IsNullFunction
             Inherits SqliteFunction
             Public Overrides Function Invoke(ByVal args() As Object) As Object
@@ -396,7 +396,8 @@ Namespace DAO
         ''' <summary>
         ''' Drops a PARAMETERS clause and makes its names, and those the code fills through
         ''' Parameters(name), SQLite parameters; [names] and names that begin with a digit are
-        ''' quoted; &amp; joins strings; DELETE * FROM loses its *. Text in quotes is left alone.
+        ''' quoted; &amp; joins strings; ISNULL(x) calls JET_ISNULL; DELETE * FROM loses its *. Text in
+        ''' quotes is left alone.
         ''' </summary>
         Public Function Translate(ByVal strSql As String, ByVal paramNames As IEnumerable(Of String)) As String
             Dim names As New HashSet(Of String)(paramNames, StringComparer.OrdinalIgnoreCase)
@@ -424,6 +425,7 @@ Namespace DAO
                                                                                Return """" & strName & """"
                                                                            End Function)
                 s = s.Replace("&", "||")
+                s = Regex.Replace(s, "\bISNULL\s*\(", "JET_ISNULL(", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "\bDELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
                 sb.Append(s)
             Next

@@ -25,7 +25,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
 
         ''' <summary>The program's folder, as VB6's App.Path.</summary>
         Public Function GetPath() As String
-            Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly().Location)
+            Return AppDomain.CurrentDomain.BaseDirectory.TrimEnd(System.IO.Path.DirectorySeparatorChar)
         End Function
 
         Private Function TwipsPerPixel(ByVal blnX As Boolean) As Double
