@@ -45,7 +45,7 @@
         Me.picCopyright.Location = New System.Drawing.Point(12, 66)
         Me.picCopyright.Name = "picCopyright"
         Me.picCopyright.Size = New System.Drawing.Size(360, 80)
-        Me.picCopyright.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.picCopyright.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.picCopyright.TabStop = False
         '
         'btnOK

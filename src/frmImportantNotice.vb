@@ -9,7 +9,9 @@ Public Class frmImportantNotice
         lblName.Text = ProstrSystemName
         lblVersion.Text = "Version " & ProstrSystemVersion
         If System.IO.File.Exists(ProstrCopyrightPath) Then
-            picCopyright.Image = System.Drawing.Image.FromFile(ProstrCopyrightPath)
+            Using bmp As New System.Drawing.Bitmap(ProstrCopyrightPath)
+                picCopyright.Image = New System.Drawing.Bitmap(bmp)
+            End Using
         End If
     End Sub
 
