@@ -58,11 +58,11 @@ Partial Public Class frmMicrowave
             txtXPIC.Enabled = True
             ' The back colour is changed together with Enabled so the field looks editable only
             ' when it accepts input.
-            txtXPIC.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtXPIC.BackColor = System.Drawing.SystemColors.Window
 
         Else
             txtXPIC.Enabled = False
-            txtXPIC.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
+            txtXPIC.BackColor = System.Drawing.SystemColors.ActiveBorder
 
         End If
 
@@ -377,6 +377,14 @@ Partial Public Class frmMicrowave
 
             optPolarization_0.Checked = True
             optPolarization_1.Checked = False
+            ' DBNull, rather than 0, marks these levels as having no value yet.
+            ' They are cleared before the TX and RX options, whose handlers read them.
+            W_valTX_Power(0) = System.DBNull.Value
+            W_valTX_Power(1) = System.DBNull.Value
+            W_valRX_Threshold(0) = System.DBNull.Value
+            W_valRX_Threshold(1) = System.DBNull.Value
+            W_valRX_Threshold(2) = System.DBNull.Value
+            W_valRX_Threshold(3) = System.DBNull.Value
             optTX_0.Checked = False
             optTX_0.TabStop = True
             optTX_1.Checked = False
@@ -406,13 +414,6 @@ Partial Public Class frmMicrowave
             txtOutage_4R.Text = ""
             txtSec_4.Text = ""
             lblHead_Nine.Text = ""
-            ' DBNull, rather than 0, marks these levels as having no value yet.
-            W_valTX_Power(0) = System.DBNull.Value
-            W_valTX_Power(1) = System.DBNull.Value
-            W_valRX_Threshold(0) = System.DBNull.Value
-            W_valRX_Threshold(1) = System.DBNull.Value
-            W_valRX_Threshold(2) = System.DBNull.Value
-            W_valRX_Threshold(3) = System.DBNull.Value
             txtXPIC.Text = ""
             ' Keeps the shared XPIC value in step with the box that was just cleared.
             ZenteviaCommon.Proobjxpic = txtXPIC.Text

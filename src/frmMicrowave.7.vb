@@ -32,12 +32,12 @@ Partial Public Class frmMicrowave
 				txtSiteB_4.Enabled = True
 				' &H80000005 marks an enabled field and &H8000000A a disabled one throughout this
 				' form.
-				txtSiteA_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-				txtSiteB_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-				txtSiteA_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-				txtSiteB_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-				cmbSiteA_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-				cmbSiteB_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				txtSiteA_2.BackColor = System.Drawing.SystemColors.Window
+				txtSiteB_2.BackColor = System.Drawing.SystemColors.Window
+				txtSiteA_4.BackColor = System.Drawing.SystemColors.Window
+				txtSiteB_4.BackColor = System.Drawing.SystemColors.Window
+				cmbSiteA_1.BackColor = System.Drawing.SystemColors.Window
+				cmbSiteB_1.BackColor = System.Drawing.SystemColors.Window
 
 				cmbSiteA_1.Enabled = True
 				cmbSiteB_1.Enabled = True
@@ -52,12 +52,12 @@ Partial Public Class frmMicrowave
 				txtSiteB_2.Text = ""
 				txtSiteA_4.Text = ""
 				txtSiteB_4.Text = ""
-				txtSiteA_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-				txtSiteB_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-				txtSiteA_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-				txtSiteB_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-				cmbSiteA_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-				cmbSiteB_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
+				txtSiteA_2.BackColor = System.Drawing.SystemColors.ActiveBorder
+				txtSiteB_2.BackColor = System.Drawing.SystemColors.ActiveBorder
+				txtSiteA_4.BackColor = System.Drawing.SystemColors.ActiveBorder
+				txtSiteB_4.BackColor = System.Drawing.SystemColors.ActiveBorder
+				cmbSiteA_1.BackColor = System.Drawing.SystemColors.ActiveBorder
+				cmbSiteB_1.BackColor = System.Drawing.SystemColors.ActiveBorder
 
 
 				cmbSiteA_1.Enabled = False
@@ -116,18 +116,18 @@ Partial Public Class frmMicrowave
 			txtLatitude_3.Enabled = True
 			txtLatitude_4.Enabled = True
 			txtLatitude_5.Enabled = True
-			txtLongitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLongitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLongitude_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLongitude_3.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLongitude_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLongitude_5.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLatitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLatitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLatitude_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLatitude_3.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLatitude_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			txtLatitude_5.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			txtLongitude_0.BackColor = System.Drawing.SystemColors.Window
+			txtLongitude_1.BackColor = System.Drawing.SystemColors.Window
+			txtLongitude_2.BackColor = System.Drawing.SystemColors.Window
+			txtLongitude_3.BackColor = System.Drawing.SystemColors.Window
+			txtLongitude_4.BackColor = System.Drawing.SystemColors.Window
+			txtLongitude_5.BackColor = System.Drawing.SystemColors.Window
+			txtLatitude_0.BackColor = System.Drawing.SystemColors.Window
+			txtLatitude_1.BackColor = System.Drawing.SystemColors.Window
+			txtLatitude_2.BackColor = System.Drawing.SystemColors.Window
+			txtLatitude_3.BackColor = System.Drawing.SystemColors.Window
+			txtLatitude_4.BackColor = System.Drawing.SystemColors.Window
+			txtLatitude_5.BackColor = System.Drawing.SystemColors.Window
 
 			' In coordinate mode the distance is computed, so txtLength is emptied, made read-only
 			' and taken out of the tab order.
@@ -139,10 +139,10 @@ Partial Public Class frmMicrowave
 			cmbLongitude_1.Enabled = True
 			cmbLatitude_0.Enabled = True
 			cmbLatitude_1.Enabled = True
-			cmbLongitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			cmbLongitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			cmbLatitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-			cmbLatitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			cmbLongitude_0.BackColor = System.Drawing.SystemColors.Window
+			cmbLongitude_1.BackColor = System.Drawing.SystemColors.Window
+			cmbLatitude_0.BackColor = System.Drawing.SystemColors.Window
+			cmbLatitude_1.BackColor = System.Drawing.SystemColors.Window
 
 			'-------2004/11/24 追加-----
 			lblFlag.Text = "T"
@@ -178,18 +178,18 @@ Partial Public Class frmMicrowave
 			txtLatitude_3.Enabled = False
 			txtLatitude_4.Enabled = False
 			txtLatitude_5.Enabled = False
-			txtLongitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLongitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLongitude_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLongitude_3.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLongitude_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLongitude_5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLatitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLatitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLatitude_2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLatitude_3.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLatitude_4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			txtLatitude_5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
+			txtLongitude_0.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLongitude_1.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLongitude_2.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLongitude_3.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLongitude_4.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLongitude_5.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLatitude_0.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLatitude_1.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLatitude_2.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLatitude_3.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLatitude_4.BackColor = System.Drawing.SystemColors.ActiveBorder
+			txtLatitude_5.BackColor = System.Drawing.SystemColors.ActiveBorder
 
 			txtLongitude_0.Text = ""
 			txtLongitude_1.Text = ""
@@ -219,10 +219,10 @@ Partial Public Class frmMicrowave
 			cmbLongitude_1.Enabled = False
 			cmbLatitude_0.Enabled = False
 			cmbLatitude_1.Enabled = False
-			cmbLongitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			cmbLongitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			cmbLatitude_0.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
-			cmbLatitude_1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
+			cmbLongitude_0.BackColor = System.Drawing.SystemColors.ActiveBorder
+			cmbLongitude_1.BackColor = System.Drawing.SystemColors.ActiveBorder
+			cmbLatitude_0.BackColor = System.Drawing.SystemColors.ActiveBorder
+			cmbLatitude_1.BackColor = System.Drawing.SystemColors.ActiveBorder
 
 			optLatitude_0.Enabled = True
 			optLatitude_1.Enabled = True

@@ -501,10 +501,10 @@ Partial Public Class frmMicrowave
 			If Index = 0 Then
 				txtFraction.Text = ""
 				txtFraction.Enabled = False
-				txtFraction.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
+				txtFraction.BackColor = System.Drawing.SystemColors.ActiveBorder
 			Else 
 				txtFraction.Enabled = True
-				txtFraction.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				txtFraction.BackColor = System.Drawing.SystemColors.Window
 			End If 
 			
 		End If 

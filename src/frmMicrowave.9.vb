@@ -160,7 +160,7 @@ Partial Public Class frmMicrowave
 			Me.cmbZone.Enabled = True
 			' With the combo enabled and the intensity read-only, the intensity can come only from
 			' the zone list.
-			Me.cmbZone.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			Me.cmbZone.BackColor = System.Drawing.SystemColors.Window
 			Me.txtIntensity.ReadOnly = True
 			Me.txtIntensity.TabStop = False
 			Me.lblFlag.Text = "T"
@@ -183,7 +183,7 @@ Partial Public Class frmMicrowave
 			
 			' 回う゛値(GLB_valRain)を無効に
 			Me.cmbZone.Enabled = False
-			Me.cmbZone.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000A)
+			Me.cmbZone.BackColor = System.Drawing.SystemColors.ActiveBorder
 			Me.txtIntensity.ReadOnly = False
 			Me.txtIntensity.TabStop = True
 			Me.lblFlag.Text = "T"

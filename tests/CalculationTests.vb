@@ -70,4 +70,18 @@ Public Class CalculationTests
         Assert.Equal("99.99920889", frm.txtOutage_4R.Text)
         Assert.Equal("5 Nines", frm.lblHead_Nine.Text)
     End Sub
+    <Fact>
+    Public Sub OpenNewPathAfterCalculation_AsksToSave_NoClearsTheForm()
+        Dim frm As frmMicrowave = OpenMainWindow(Nothing)
+        frm.txtProjectName.Text = "Coast"
+        FillLink(frm, "14MHz")
+        Using answers As New MessageBoxAnswers(DialogResult.No)
+            frm.cmdButton_1.PerformClick()
+            Assert.Single(answers.Texts)
+            Assert.Contains("new path", answers.Texts(0))
+        End Using
+        Assert.Equal("NEW", frm.lblPathNo.Text)
+        Assert.Equal("", frm.txtTX.Text)
+        Assert.Equal("", frm.txtOutage_0.Text)
+    End Sub
 End Class
