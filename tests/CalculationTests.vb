@@ -6,7 +6,7 @@ Public Class CalculationTests
         TestSetup.CloseWindows()
     End Sub
 
-    Private Shared Sub FillLink(ByVal frm As frmMicrowave, ByVal strCapacity As String)
+    Public Shared Sub FillLink(ByVal frm As frmMicrowave, ByVal strCapacity As String)
         With frm
             .txtStation_0.Text = "ALPHA"
             .txtStation_1.Text = "BRAVO"
