@@ -53,4 +53,31 @@ Public Class ExportReportTests
         Assert.Contains("B_Station_NameA: ECHO", strText)
         Assert.DoesNotContain("CHARLIE", strText)
     End Sub
+    ''' <summary>Selected paths fill W_PRINT1 to W_PRINT5 in turn, five to a row.</summary>
+    <Fact>
+    Public Sub ReportSlots_FiveTablesToARow()
+        Dim frm As frmMicrowave = OpenMainWindow(Nothing)
+        Dim strFile As String = SaveTests.NewProjectFile()
+        ZenteviaCommon.ProstrProjectFile = strFile
+        frm.txtProjectName.Text = "Seven"
+        For i As Integer = 1 To 7
+            frm.txtStation_0.Text = "A" & i : frm.txtStation_1.Text = "B" & i
+            Pick(frm.cmbSeries, "iZENTEVIA")
+            Using answers As New MessageBoxAnswers(DialogResult.Yes)
+                frm.cmdButton_3.PerformClick()
+            End Using
+        Next
+        Dim objPrint As frmPrintPreview = OpenFrom(Of frmPrintPreview)(frm)
+        Using answers As New MessageBoxAnswers()
+            objPrint.cmdButton_0.PerformClick()
+            Assert.Empty(answers.Texts)
+        End Using
+        Assert.Empty(Application.OpenForms.OfType(Of frmOutputPreview))
+        objPrint.chkSelectAll.CheckState = CheckState.Checked
+        objPrint.cmdButton_0.PerformClick()
+        Assert.Equal({"1:A1", "2:A6"}, SaveTests.Rows(strFile, "SELECT ID & ':' & [1_Station_NameA] FROM W_PRINT1 ORDER BY ID"))
+        Assert.Equal({"1:A2", "2:A7"}, SaveTests.Rows(strFile, "SELECT ID & ':' & [2_Station_NameA] FROM W_PRINT2 ORDER BY ID"))
+        Assert.Equal({"1:A5"}, SaveTests.Rows(strFile, "SELECT ID & ':' & [5_Station_NameA] FROM W_PRINT5 ORDER BY ID"))
+        Assert.Equal({"Seven", "Seven"}, SaveTests.Rows(strFile, "SELECT Project_Name FROM W_PRINT1"))
+    End Sub
 End Class

@@ -54,4 +54,27 @@ Public Class SaveTests
         Assert.Equal({"Coast"}, Rows(ZenteviaCommon.ProstrProjectFile, "SELECT Project_Name FROM T_PROJECT"))
         Assert.Equal(2, frm.cmbPath.Items.Count)
     End Sub
+    <Fact>
+    Public Sub SaveOfAStationPairAlreadySaved_AsksToOverwriteThatPath()
+        Dim frm As frmMicrowave = OpenMainWindow(ProjectTests.ProjectWithThreePaths())
+        frm.cmdButton_1.PerformClick()
+        frm.txtStation_0.Text = "CHARLIE" : frm.txtStation_1.Text = "DELTA"
+        Pick(frm.cmbSeries, "eZENTEVIA")
+        Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            frm.cmdButton_3.PerformClick()
+            Assert.Contains("No. 2", answers.Texts(0))
+        End Using
+        Assert.Equal({"7", "8", "7"}, Rows(ZenteviaCommon.ProstrProjectFile, "SELECT Series FROM T_PATH ORDER BY Path_No"))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateToTheStationPairOfAnotherPath_IsRefused()
+        Dim frm As frmMicrowave = OpenMainWindow(ProjectTests.ProjectWithThreePaths())
+        frm.txtStation_0.Text = "ECHO" : frm.txtStation_1.Text = "FOXTROT"
+        Using answers As New MessageBoxAnswers(DialogResult.OK)
+            frm.cmdButton_2.PerformClick()
+            Assert.Contains("No. 3", answers.Texts(0))
+        End Using
+        Assert.Equal({"ALPHA", "CHARLIE", "ECHO"}, Rows(ZenteviaCommon.ProstrProjectFile, "SELECT StationA FROM T_PATH ORDER BY Path_No"))
+    End Sub
 End Class
