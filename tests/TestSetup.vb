@@ -45,6 +45,10 @@ Public Module TestSetup
             If TypeOf objForm Is frmMicrowave Then CType(objForm, frmMicrowave).lblFlag.Text = "F"
             objForm.Dispose()
         Next
+        ' Fonts left to the finalizer thread are freed here, while no window draws: libgdiplus
+        ' and fontconfig are not safe to free a font on one thread while another draws.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Public Function CallPrivate(ByVal objTarget As Object, ByVal strName As String, ParamArray args() As Object) As Object
@@ -68,7 +72,8 @@ End Module
 
 ''' <summary>
 ''' Answers the program's message boxes and file dialogs in turn, as a user does: a DialogResult
-''' presses that button of a message box, a String types that file name into an open or save
+''' presses that button of a message box, a dialog of the program's own is closed with its OK
+''' button, a String types that file name into an open or save
 ''' dialog and presses its Open or Save button. Message texts are kept. Dispose it when the
 ''' answered step is done.
 ''' </summary>
@@ -102,6 +107,11 @@ Public Class MessageBoxAnswers
                 Dim objText As FieldInfo = objForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Texts.Add(If(objText Is Nothing, objForm.Text, CStr(objText.GetValue(objForm))))
                 objForm.DialogResult = If(fobjAnswers.Count > 0 AndAlso TypeOf fobjAnswers.Peek() Is DialogResult, CType(fobjAnswers.Dequeue(), DialogResult), DialogResult.Cancel)
+                Return
+            ElseIf objForm.Modal AndAlso objForm.AcceptButton IsNot Nothing AndAlso objForm.GetType().Name <> "DialogForm" Then
+                ' A dialog of the program's own, such as Help > About: its OK button.
+                Texts.Add(objForm.Text)
+                objForm.AcceptButton.PerformClick()
                 Return
             ElseIf objForm.GetType().Name = "DialogForm" Then
                 Dim controls As IEnumerable(Of Control) = Descendants(objForm)

@@ -1,0 +1,43 @@
+''' <summary>The Welcome window's Help > About and the main window's map buttons.</summary>
+Public Class WindowTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        TestSetup.CloseWindows()
+    End Sub
+
+    <Fact>
+    Public Sub HelpAbout_ShowsNameVersionAndCopyright()
+        TestSetup.Start()
+        Dim objWelcome As New frmWelcome
+        objWelcome.Show()
+        Dim objNotice As frmImportantNotice = Nothing
+        Dim objSeen As EventHandler = Sub() If objNotice Is Nothing Then objNotice = Application.OpenForms.OfType(Of frmImportantNotice).FirstOrDefault()
+        AddHandler Application.Idle, objSeen
+        Using answers As New MessageBoxAnswers()
+            objWelcome.mnuHelpAbout.PerformClick()
+            Assert.Equal({"About BrineDor"}, answers.Texts)
+        End Using
+        RemoveHandler Application.Idle, objSeen
+        Assert.Equal("CALTETIX BrineDor", objNotice.lblName.Text)
+        Assert.Equal("Version 1.0.0", objNotice.lblVersion.Text)
+        Assert.NotNull(objNotice.picCopyright.Image)
+        Assert.True(objWelcome.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub MapButtons_OneWindowFollowsTheButtonPressed()
+        Dim frm As frmMicrowave = OpenMainWindow(Nothing)
+        frm.tabMain.SelectedIndex = 1
+        frm.OptionMonth_3.Checked = True
+        frm.cmdButton_8.PerformClick()
+        Dim objMap As frmMap = Application.OpenForms.OfType(Of frmMap).Single()
+        Assert.Contains("Climatic Variables", objMap.Text)
+        Assert.Equal(ZenteviaCommon.ProstrClimaticVariablesMapPath4, objMap.ProstrMapFilePath)
+        Assert.NotNull(objMap.picMap.Image)
+        frm.cmdButton_10.PerformClick()
+        Assert.Same(objMap, Application.OpenForms.OfType(Of frmMap).Single())
+        Assert.Contains("Rain Zone", objMap.Text)
+        Assert.Equal(ZenteviaCommon.ProstrRainZoneMapPath1, objMap.ProstrMapFilePath)
+    End Sub
+End Class
