@@ -9,9 +9,6 @@ Imports Mono.Data.Sqlite
 Namespace DAO
 
     Public Enum RecordsetTypeEnum
-        dbOpenTable = 1
-        dbOpenDynaset = 2
-        dbOpenSnapshot = 4
         dbOpenForwardOnly = 8
     End Enum
 
@@ -163,12 +160,10 @@ Namespace DAO
     Public Class Field
         Private ReadOnly fobjFields As Fields
         Private ReadOnly fintIndex As Integer
-        Public ReadOnly Name As String
 
-        Friend Sub New(ByVal objFields As Fields, ByVal intIndex As Integer, ByVal strName As String)
+        Friend Sub New(ByVal objFields As Fields, ByVal intIndex As Integer)
             fobjFields = objFields
             fintIndex = intIndex
-            Name = strName
         End Sub
 
         Public Property Value As Object
@@ -193,12 +188,6 @@ Namespace DAO
             fstrTable = strTable
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Names.Count
-            End Get
-        End Property
-
         ''' <summary>A field by position or by name; names are found without regard to case, as in Jet.</summary>
         Default Public ReadOnly Property Item(ByVal Index As Object) As Field
             Get
@@ -210,7 +199,7 @@ Namespace DAO
                     intIndex = CInt(Index)
                     If intIndex < 0 OrElse intIndex >= Names.Count Then Throw New IndexOutOfRangeException("Item not found in this collection.")
                 End If
-                Return New Field(Me, intIndex, Names(intIndex))
+                Return New Field(Me, intIndex)
             End Get
         End Property
 
