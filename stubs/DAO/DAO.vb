@@ -105,7 +105,6 @@ Namespace DAO
 
         Friend Sub New(ByVal objDB As Database, ByVal Name As String)
             Fields = New Fields(Nothing, objDB, Name)
-            Fields.Refresh()
         End Sub
     End Class
 
