@@ -30,8 +30,8 @@ Partial Public Class frmMicrowave
 				txtSiteB_2.Enabled = True
 				txtSiteA_4.Enabled = True
 				txtSiteB_4.Enabled = True
-				' &H80000005 marks an enabled field and &H8000000A a disabled one throughout this
-				' form.
+				' SystemColors.Window marks an enabled field and SystemColors.ActiveBorder a disabled one
+				' throughout this form.
 				txtSiteA_2.BackColor = System.Drawing.SystemColors.Window
 				txtSiteB_2.BackColor = System.Drawing.SystemColors.Window
 				txtSiteA_4.BackColor = System.Drawing.SystemColors.Window

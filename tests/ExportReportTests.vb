@@ -38,6 +38,13 @@ Public Class ExportReportTests
     <Fact>
     Public Sub ReportPreview_ShowsChosenPathsAndTheEditedOne()
         Dim frm As frmMicrowave = OpenMainWindow(ProjectTests.ProjectWithThreePaths())
+        frm.cmdButton_1.PerformClick()
+        CalculationTests.FillLink(frm, "14MHz")
+        frm.txtStation_0.Text = "ECHO" : frm.txtStation_1.Text = "FOXTROT"
+        Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            frm.cmdButton_3.PerformClick()
+        End Using
+        frm.cmbPath.SelectedIndex = 0
         frm.txtStation_1.Text = "ZULU"
         Dim objPrint As frmPrintPreview = OpenFrom(Of frmPrintPreview)(frm)
         Assert.StartsWith("*   1  ALPHA", objPrint.lstPath.Items(0).ToString())
@@ -52,6 +59,7 @@ Public Class ExportReportTests
         Assert.Contains("A_Station_NameB: ZULU", strText)
         Assert.Contains("B_Station_NameA: ECHO", strText)
         Assert.DoesNotContain("CHARLIE", strText)
+        Assert.Contains("B_Mult_ITU_Worst_2: 104" & Environment.NewLine, strText)
     End Sub
     ''' <summary>Selected paths fill W_PRINT1 to W_PRINT5 in turn, five to a row.</summary>
     <Fact>

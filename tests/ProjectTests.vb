@@ -80,6 +80,17 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub RemoveOfAPathWhoseStationsChanged_IsRefused()
+        Dim frm As frmMicrowave = OpenMainWindow(ProjectWithThreePaths())
+        frm.txtStation_1.Text = "ZULU"
+        Using answers As New MessageBoxAnswers(DialogResult.OK)
+            frm.cmdButton_6.PerformClick()
+            Assert.EndsWith(vbCrLf & "SiteA : ALPHA" & vbCrLf & "SiteB : ZULU" & vbCrLf & "Path No : 1", answers.Texts(0))
+        End Using
+        Assert.Equal(3, SaveTests.Rows(ZenteviaCommon.ProstrProjectFile, "SELECT StationA FROM T_PATH").Count)
+    End Sub
+
+    <Fact>
     Public Sub CloseWithUnsavedChanges_AsksThenReturnsToWelcome()
         Dim frm As frmMicrowave = OpenMainWindow(ProjectWithThreePaths())
         frm.txtStation_1.Text = "ZULU"

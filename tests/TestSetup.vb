@@ -73,9 +73,8 @@ End Module
 ''' <summary>
 ''' Answers the program's message boxes and file dialogs in turn, as a user does: a DialogResult
 ''' presses that button of a message box, a dialog of the program's own is closed with its OK
-''' button, a String types that file name into an open or save
-''' dialog and presses its Open or Save button. Message texts are kept. Dispose it when the
-''' answered step is done.
+''' button, a String types that file name into an open or save dialog and presses its Open or
+''' Save button. Message texts and own dialogs are kept. Dispose it when the answered step is done.
 ''' </summary>
 Public Class MessageBoxAnswers
     Implements IDisposable
@@ -83,6 +82,7 @@ Public Class MessageBoxAnswers
     Private ReadOnly fobjAnswers As New Queue(Of Object)
     Private WithEvents fobjTimer As New Timer With {.Interval = 50}
     Public ReadOnly Texts As New List(Of String)
+    Public ReadOnly Dialogs As New List(Of Form)
 
     Public Sub New(ParamArray answers() As Object)
         For Each answer As Object In answers
@@ -111,6 +111,7 @@ Public Class MessageBoxAnswers
             ElseIf objForm.Modal AndAlso objForm.AcceptButton IsNot Nothing AndAlso objForm.GetType().Name <> "DialogForm" Then
                 ' A dialog of the program's own, such as Help > About: its OK button.
                 Texts.Add(objForm.Text)
+                Dialogs.Add(objForm)
                 objForm.AcceptButton.PerformClick()
                 Return
             ElseIf objForm.GetType().Name = "DialogForm" Then

@@ -11,14 +11,12 @@ Public Class WindowTests
         TestSetup.Start()
         Dim objWelcome As New frmWelcome
         objWelcome.Show()
-        Dim objNotice As frmImportantNotice = Nothing
-        Dim objSeen As EventHandler = Sub() If objNotice Is Nothing Then objNotice = Application.OpenForms.OfType(Of frmImportantNotice).FirstOrDefault()
-        AddHandler Application.Idle, objSeen
+        Dim objNotice As frmImportantNotice
         Using answers As New MessageBoxAnswers()
             objWelcome.mnuHelpAbout.PerformClick()
             Assert.Equal({"About BrineDor"}, answers.Texts)
+            objNotice = answers.Dialogs.OfType(Of frmImportantNotice).Single()
         End Using
-        RemoveHandler Application.Idle, objSeen
         Assert.Equal("CALTETIX BrineDor", objNotice.lblName.Text)
         Assert.Equal("Version 1.0.0", objNotice.lblVersion.Text)
         Assert.NotNull(objNotice.picCopyright.Image)

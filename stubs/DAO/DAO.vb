@@ -364,12 +364,13 @@ Namespace DAO
             End Function
         End Class
 
-        ''' <summary>Jet's Format(value, pattern), formatted as Visual Basic formats it.</summary>
+        ''' <summary>Jet's Format(value, pattern), formatted as Visual Basic formats it; text that reads as a number is formatted as that number, as Jet does.</summary>
         <SqliteFunction(Name:="FORMAT", Arguments:=2, FuncType:=FunctionType.Scalar)>
         Public Class FormatFunction
             Inherits SqliteFunction
             Public Overrides Function Invoke(ByVal args() As Object) As Object
                 If args(0) Is Nothing OrElse IsDBNull(args(0)) Then Return DBNull.Value
+                If TypeOf args(0) Is String AndAlso IsNumeric(args(0)) Then args(0) = CDbl(args(0))
                 Return Strings.Format(args(0), CStr(args(1)))
             End Function
         End Class
