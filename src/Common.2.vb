@@ -111,7 +111,7 @@ Public Class LogCommon
             ' Create the day's file when it does not exist yet; the writer below opens it for
             ' append.
             If Not objFileInfo.Exists() Then
-                Dim stream As System.IO.FileStream = objFileInfo.Open(IO.FileMode.CreateNew)
+                Dim stream As System.IO.FileStream = objFileInfo.Open(IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.ReadWrite)
                 stream.Close()
             End If
 
