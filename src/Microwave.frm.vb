@@ -380,8 +380,8 @@ Partial Public Class frmMicrowave
                     objPreMod.MoveNext()
                 End While
 
-                cmbCapacity.DataSource = objClmn
                 cmbModulation.DataSource = objItem
+                cmbCapacity.DataSource = objClmn
 
                 blnFound = False
                 With cmbCapacity
