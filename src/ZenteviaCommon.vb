@@ -1294,7 +1294,7 @@ error_handle:
                 ' C/N are both required, and a blank one stops the calculation.
                 blnCCDP = True
                 If IsBlank(ProobjCross_Pol) Or IsBlank(objC_N) Then
-                    ExecuteQueryDefClosing(objQD, objRS)
+                    objQD.Close()
                     LogCommon.WriteLog(3, fstrMyClassName, strMyMethodName, "dblTX_CCDP Is Not Blank")
                     LogCommon.WriteLog(3, fstrMyClassName, strMyMethodName, "fobjCross_Pol Is Blank" & " Or dblC_N Is Blank")
                     LogCommon.WriteEndMethodLog(fstrMyClassName, strMyMethodName)
@@ -1315,7 +1315,7 @@ error_handle:
                 ElseIf prmobjForm.optPolarization_1.Checked = True Then
                     strSQL = "SELECT K_HPOL,A_HPOL FROM POLARIZATION"
                 Else
-                    ExecuteQueryDefClosing(objQD, objRS)
+                    objQD.Close()
                     LogCommon.WriteLog(3, fstrMyClassName, strMyMethodName, prmobjForm.Name & ".optPolarization Is No Checked")
                     LogCommon.WriteEndMethodLog(fstrMyClassName, strMyMethodName)
                     Exit Sub
@@ -1336,6 +1336,8 @@ error_handle:
                 ' varInten is overwritten by gains and spacings in step 4.2. Example: k 0.01, a
                 ' 1.2 and intensity 42 give 0.01 × 88.7 ≈ 0.887.
                 dblInten = CDbl(varInten(0)) * Math.Pow(CDbl(prmobjForm.txtIntensity.Text), CDbl(varInten(1)))
+            Else
+                objQD.Close()
             End If
 
 
@@ -2504,6 +2506,8 @@ Exit_PROCESSING:
             End With
 
             ExecuteDatabaseClosing(objDB, objQD, objRS)
+
+            GLB_Record_Creation = True
 
         Catch ex As Exception
             ExecuteDatabaseClosing(objDB, objQD, objRS)
