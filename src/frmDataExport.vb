@@ -1177,7 +1177,7 @@ Public Class frmDataExport
         Dim inti As Integer
         Dim lngCount As Integer
         Dim strQuery As String
-        Dim SortArray() As Object = Nothing
+        Dim SortArray() As Object = {}
         Dim swap As Object
         Dim WS As DAO.Database
         Dim qd As DAO.QueryDef
