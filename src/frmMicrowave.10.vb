@@ -154,7 +154,7 @@ Partial Public Class frmMicrowave
 			lblFlag.Text = "T"
 			Call lblFlag_Change()
 			
-			If txtTX.Text <> "" And txtTX.Text <> "N/A" And txtRX.Text <> "" And txtRX.Text <> "N/A" Then
+			If txtTX.Text <> "" And txtTX.Text <> "N/A" And txtRX.Text <> "" And txtRX.Text <> "N/A" And txtTX.Text <> "-" Then
 				txtSystemGain.Text = (Math.Abs(CDbl(txtTX.Text)) + Math.Abs(CDbl(txtRX.Text))).ToString
 			Else
 				txtSystemGain.Text = ""
@@ -205,7 +205,7 @@ Partial Public Class frmMicrowave
 			Exit Sub
 		End If
 		
-		If txtSiteA_3.Text <> "" And txtSiteB_3.Text <> "" And txtTX.Text <> "" And txtFreeSpaceLoss.Text <> "" And txtSpan_Att.Text <> "" Then
+		If txtSiteA_3.Text <> "" And txtSiteB_3.Text <> "" And txtTX.Text <> "" And txtFreeSpaceLoss.Text <> "" And txtSpan_Att.Text <> "" And txtTX.Text <> "-" Then
 			ProdblSignal_Level = CDbl(txtSiteA_3.Text) + CDbl(txtSiteB_3.Text) + CDbl(txtTX.Text) - (ProdblSpace_Loss + CDbl(txtSpan_Att.Text))
 			If ProstrFormatType = "0" Then
 				txtSignal_Level.Text = VB6.Format(ProdblSignal_Level, "#0" & GetDecimalMark & "0")
@@ -228,7 +228,7 @@ Partial Public Class frmMicrowave
 		lblFlag.Text = "T"
 		Call lblFlag_Change()
 		
-		If txtSiteA_3.Text <> "" And txtSiteB_3.Text <> "" And txtTX.Text <> "" And txtFreeSpaceLoss.Text <> "" And txtSpan_Att.Text <> "" Then
+		If txtSiteA_3.Text <> "" And txtSiteB_3.Text <> "" And txtTX.Text <> "" And txtFreeSpaceLoss.Text <> "" And txtSpan_Att.Text <> "" And txtTX.Text <> "-" Then
 			ProdblSignal_Level = CDbl(txtSiteA_3.Text) + CDbl(txtSiteB_3.Text) + CDbl(txtTX.Text) - (ProdblSpace_Loss + CDbl(txtSpan_Att.Text))
 			If ProstrFormatType = "0" Then
 				txtSignal_Level.Text = VB6.Format(ProdblSignal_Level, "#0" & GetDecimalMark & "0")
