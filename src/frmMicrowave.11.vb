@@ -335,8 +335,8 @@ Partial Public Class frmMicrowave
 
             objRs = objQy.OpenRecordset
 
-            ' If several rows match, the last one wins. If none match, ProobjXPIC is not reset
-            ' here and keeps its earlier value.
+            ' If several rows match, the last one wins. If none match, ProobjXPIC stays empty.
+            ProobjXPIC = ""
             Do While Not objRs.EOF
                 'ココで代入
                 ProobjXPIC = objRs.Fields("XPIC_factor").Value
