@@ -385,7 +385,7 @@ Partial Public Class frmMicrowave
 				' An item is selected when its first four characters equal the shown path number.
 				' The loop does not stop, so the last match wins.
 				For i = 0 To cmbPath.Items.Count - 1
-					If CInt(VB.LTrim(VB.Left(VB.Compatibility.VB6.Support.GetItemString(cmbPath, i), 4))) = CInt(lblPathNo.Text) Then
+					If IsNumeric(VB.LTrim(VB.Left(VB.Compatibility.VB6.Support.GetItemString(cmbPath, i), 4))) AndAlso CInt(VB.LTrim(VB.Left(VB.Compatibility.VB6.Support.GetItemString(cmbPath, i), 4))) = CInt(lblPathNo.Text) Then
 						cmbPath.SelectedIndex = i
 					End If
 				Next
@@ -399,8 +399,13 @@ Partial Public Class frmMicrowave
 			Me.Enabled = True
 
 			' Release object
+			W_AUTOFLAG = False
+			If Not objRD Is Nothing Then objRD.Close()
+			If Not objQD Is Nothing Then objQD.Close()
+			If Not objDB Is Nothing Then objDB.Close()
 			objRD = Nothing
 			objQD = Nothing
+			objDB = Nothing
 
 			MsgBox(myException.Message, MsgBoxStyle.Critical, BrineDor.ZenteviaCommon.ProstrDialogTitleSystemError)
 			LogCommon.WriteErrLog(fstrMyClassName, "cmdButton_Click", myException.Message, myException)
@@ -409,8 +414,13 @@ Partial Public Class frmMicrowave
 			Me.Enabled = True
 
 			' Release object
+			W_AUTOFLAG = False
+			If Not objRD Is Nothing Then objRD.Close()
+			If Not objQD Is Nothing Then objQD.Close()
+			If Not objDB Is Nothing Then objDB.Close()
 			objRD = Nothing
 			objQD = Nothing
+			objDB = Nothing
 
 			MsgBox(exception.Message, MsgBoxStyle.Critical, BrineDor.ZenteviaCommon.ProstrDialogTitleSystemError)
 			LogCommon.WriteErrLog(fstrMyClassName, "cmdButton_Click", exception.Message, exception)
