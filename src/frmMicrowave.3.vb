@@ -195,6 +195,7 @@ Partial Public Class frmMicrowave
 
             ' Cleared before filling so cmbPath holds only this project's paths, in Path_No order.
             cmbPath.Items.Clear()
+            Call Common.ExecuteObjectClosing(objRecSet)
             objRecSet = objDB.OpenRecordset("SELECT PATH_NO,Station_Name FROM T_PATH ORDER BY Path_No", DAO.RecordsetTypeEnum.dbOpenForwardOnly)
             '  2006.04.11  追加
 
@@ -202,6 +203,8 @@ Partial Public Class frmMicrowave
                 ' A project with no saved paths opens in NEW mode, which sets W_AUTOFLAG back to
                 ' False itself.
                 Call MicroWave_NEW_Data_Set()
+                Call Common.ExecuteObjectClosing(objRecSet)
+                Call Common.ExecuteObjectClosing(objDB)
                 Exit Sub
             End If
 
@@ -237,6 +240,8 @@ Partial Public Class frmMicrowave
 
 
         Catch excpt As OriginalException
+            Call Common.ExecuteObjectClosing(objRecSet)
+            Call Common.ExecuteObjectClosing(objDB)
             Throw excpt
 
         Catch excpt As Exception
