@@ -43,6 +43,7 @@ Partial Public Class frmMicrowave
 			objRec.Close()
 			objRec = Nothing
 			
+			objDB.Close()
 			' オブジェクトの作成
 			objDB = ProobjWS.OpenDatabase(ProstrProjectFile, , , )
 			
@@ -509,70 +510,71 @@ Partial Public Class frmMicrowave
 				End Select
 			End If
 			
-			' Unlike the cross-polarisation block above, nothing here checks that a series is
-			' selected. If none is selected, for instance because the stored Series matched no
-			' list key, SelectedItem is Nothing, reading Key raises an exception, and the load
-			' ends in the Catch. When a series is selected, keys 0 and 8 to 11 enable only the
-			' first transmit-power option. Keys 2 and 4 enable the first two, and keys 1, 3, 5 to
-			' 7, 12 and 13 enable all three. Any other key leaves every Enabled state as it was,
-			' and the checked state loaded above is not changed by disabling.
-			If CInt(Me.cmbSeries.SelectedItem.Key) = 0 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = False
-				Me.optTX_2.Enabled = False
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 1 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 2 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = False
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 3 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 4 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = False
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 5 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 6 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 7 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 8 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = False
-				Me.optTX_2.Enabled = False
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 9 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = False
-				Me.optTX_2.Enabled = False
-            ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 10 Then
-                Me.optTX_0.Enabled = True
-                Me.optTX_1.Enabled = False
-                Me.optTX_2.Enabled = False
-            ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 11 Then
-                Me.optTX_0.Enabled = True
-                Me.optTX_1.Enabled = False
-                Me.optTX_2.Enabled = False
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 12 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 13 Then 
-				Me.optTX_0.Enabled = True
-				Me.optTX_1.Enabled = True
-				Me.optTX_2.Enabled = True
-			End If 
+			' As in the cross-polarisation block above, nothing is changed when no series is
+			' selected, for instance because the stored Series matched no list key. When a series
+			' is selected, keys 0 and 8 to 11 enable only the first transmit-power option. Keys 2
+			' and 4 enable the first two, and keys 1, 3, 5 to 7, 12 and 13 enable all three. Any
+			' other key leaves every Enabled state as it was, and the checked state loaded above
+			' is not changed by disabling.
+			If Me.cmbSeries.SelectedIndex <> -1 Then
+				If CInt(Me.cmbSeries.SelectedItem.Key) = 0 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = False
+					Me.optTX_2.Enabled = False
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 1 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 2 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = False
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 3 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 4 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = False
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 5 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 6 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 7 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 8 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = False
+					Me.optTX_2.Enabled = False
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 9 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = False
+					Me.optTX_2.Enabled = False
+                ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 10 Then
+                    Me.optTX_0.Enabled = True
+                    Me.optTX_1.Enabled = False
+                    Me.optTX_2.Enabled = False
+                ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 11 Then
+                    Me.optTX_0.Enabled = True
+                    Me.optTX_1.Enabled = False
+                    Me.optTX_2.Enabled = False
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 12 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 13 Then 
+					Me.optTX_0.Enabled = True
+					Me.optTX_1.Enabled = True
+					Me.optTX_2.Enabled = True
+				End If 
+			End If
 			
             'UPGRADE_WARNING: オブジェクト txtTX.Text の既定のプロパティに Null を代入できません。 詳しくは、'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6BA9B8D2-2A32-4B6E-8D36-44949974A5B4"' をクリックしてください。
             Me.txtTX.Text = Common.NullChange(objRec.Fields("TX_Power").Value)
