@@ -190,6 +190,8 @@ Partial Public Class frmMicrowave
 							
 							strMsg = MessageCommon.GetMessageString("CHK003", txtStation_0.Text, txtStation_1.Text)
 							If (MsgBox(strMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ZenteviaCommon.ProstrDialogTitleConfirmation) = MsgBoxResult.No) Then
+								objQD.Close()
+								objDB.Close()
 								eventArgs.Cancel = True
 								Exit Sub
 							End If
@@ -221,6 +223,9 @@ Partial Public Class frmMicrowave
 								If (CInt(objRS.Fields("Path_No").Value) <> CInt(lblPathNo.Text)) Then
 									strMsg = MessageCommon.GetMessageString("CHK006", txtStation_0.Text, txtStation_1.Text, Str(objRS.Fields("Path_No").Value))
 									If (MsgBox(strMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ZenteviaCommon.ProstrDialogTitleConfirmation) = MsgBoxResult.No) Then
+										objRS.Close()
+										objQD.Close()
+										objDB.Close()
 										eventArgs.Cancel = True
 										Exit Sub
 									End If
@@ -228,6 +233,9 @@ Partial Public Class frmMicrowave
 							Else
 								strMsg = MessageCommon.GetMessageString("CHK006", txtStation_0.Text, txtStation_1.Text, Str(objRS.Fields("Path_No").Value))
 								If (MsgBox(strMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ZenteviaCommon.ProstrDialogTitleConfirmation) = MsgBoxResult.No) Then
+									objRS.Close()
+									objQD.Close()
+									objDB.Close()
 									eventArgs.Cancel = True
 									Exit Sub
 								End If
@@ -679,6 +687,7 @@ Partial Public Class frmMicrowave
 					fraBigFrame_13.Enabled = True
 					fraBigFrame_14.Enabled = True
 					fraBigFrame_15.Enabled = True
+					fraBigFrame_16.Enabled = False
 					
 			End Select
 			pintBeforeIndex = tabMain.SelectedIndex
