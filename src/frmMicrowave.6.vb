@@ -64,6 +64,8 @@ Partial Public Class frmMicrowave
             End If
 
             rs.Close()
+            query.Close()
+            db.Close()
 
         Else
 
@@ -219,7 +221,7 @@ Partial Public Class frmMicrowave
             '選択されたシリーズのインデックス
             Dim intCurrentCmbSeriesIndex As Integer = Me.cmbSeries.SelectedIndex
             Dim IntState As Short
-            Dim intKey As Integer = Me.cmbSeries.SelectedItem.Key()
+            Dim intKey As Integer
 
             'パス(スポット)のレコードセット
             Dim rstPath As DAO.Recordset = Nothing
@@ -253,6 +255,7 @@ Partial Public Class frmMicrowave
                     fintCmbModulation = -1
                     Exit Sub
                 End If
+                intKey = Me.cmbSeries.SelectedItem.Key()
 
                 '　シリーズが存在すれば値を設定する。
                 fintCmbSeriesIndex = Me.cmbSeries.SelectedIndex
