@@ -7,13 +7,13 @@ Public Class frmOutputPreview
 	''' start.
 	''' </summary>
 	Private Sub frmOutputPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-		Me.crPreview.Width = Me.Width
-		Me.crPreview.Height = Me.Height
+		Me.crPreview.Width = Me.ClientSize.Width
+		Me.crPreview.Height = Me.ClientSize.Height
 	End Sub
 
 	Private Sub frmOutputPreview_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-		Me.crPreview.Width = Me.Width
-		Me.crPreview.Height = Me.Height
+		Me.crPreview.Width = Me.ClientSize.Width
+		Me.crPreview.Height = Me.ClientSize.Height
 	End Sub
 
 
