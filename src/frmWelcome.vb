@@ -34,6 +34,7 @@ Partial Public Class frmWelcome
 	Private Sub OpenPopup_HelpAbout()
 		Dim _FmImportantPopup As frmImportantNotice = New frmImportantNotice()
 		_FmImportantPopup.ShowDialog(Me)
+		_FmImportantPopup.Dispose()
 
 	End Sub
 
@@ -41,9 +42,10 @@ Partial Public Class frmWelcome
 		If (System.IO.File.Exists(fstrLogo1FilePath)) Then
 			' Logo 1 is stretched to the box. Logo 2 below is drawn at its own size and the box is
 			' resized to fit.
-			Dim bmp As New System.Drawing.Bitmap(fstrLogo1FilePath)
-			e.Graphics.DrawImage(bmp, 0, 0, picLogo1.Width, _
-			picLogo1.Height)
+			Using bmp As New System.Drawing.Bitmap(fstrLogo1FilePath)
+				e.Graphics.DrawImage(bmp, 0, 0, picLogo1.Width, _
+				picLogo1.Height)
+			End Using
 			picLogo1.BorderStyle = BorderStyle.Fixed3D
 		End If
 
@@ -51,10 +53,11 @@ Partial Public Class frmWelcome
 	Private Sub picLogo2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles picLogo2.Paint
 
 		If (System.IO.File.Exists(fstrLogo2FilePath)) Then
-			Dim bmp As New System.Drawing.Bitmap(fstrLogo2FilePath)
-			e.Graphics.DrawImage(bmp, 0, 0, bmp.Width, bmp.Height)
-			picLogo2.Width = bmp.Width
-			picLogo2.Height = bmp.Height
+			Using bmp As New System.Drawing.Bitmap(fstrLogo2FilePath)
+				e.Graphics.DrawImage(bmp, 0, 0, bmp.Width, bmp.Height)
+				picLogo2.Width = bmp.Width
+				picLogo2.Height = bmp.Height
+			End Using
 		Else
 			' With no logo file the box shrinks to 1×1 so it does not show.
 			picLogo2.Width = 1
@@ -189,6 +192,11 @@ Partial Public Class frmWelcome
 
 		Try
 			consMethod = ""
+			If ProobjWS Is Nothing Then
+				ProobjWS = DAODBEngine_definst.Workspaces.Item(0)
+				ProobjDB = ProobjWS.OpenDatabase(IIf(Microsoft.VisualBasic.Strings.Right(GetAppPath, 1) = ProstrPathSign, _
+					GetAppPath & ProstrMasterDatabaseFile, GetAppPath & ProstrPathSign & ProstrMasterDatabaseFile).ToString)
+			End If
 
 			ProstrProjectFile = ""
 
@@ -220,9 +228,11 @@ Partial Public Class frmWelcome
 				If IsBlank(ProstrRet) = False Then
 
 					ProstrProjectFile = ProstrRet
-					' Old files get missing columns added before use. Its result is not checked,
-					' because any failure inside it is caught there.
-					Call CheckProjectFiles(ProstrProjectFile)
+					' Old files get missing columns added before use. A False result is raised as
+					' an error so that it is reported as ERR002.
+					If CheckProjectFiles(ProstrProjectFile) = False Then
+						Throw New OriginalException("CheckProjectFiles: " & ProstrProjectFile)
+					End If
 
 
 					' Opening and closing the file confirms it is a readable DAO database. A
@@ -352,9 +362,11 @@ Partial Public Class frmWelcome
 					db.TableDefs.Item("W_PRINT5").Fields.Refresh()
 				End Try
 				db.Close()
+				db = Nothing
 			Next
 			CheckProjectFiles = True
 		Catch ex As Exception
+			If db IsNot Nothing Then db.Close()
 			CheckProjectFiles = False
 		End Try
 	End Function

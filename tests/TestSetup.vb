@@ -83,6 +83,8 @@ Public Class MessageBoxAnswers
     Private WithEvents fobjTimer As New Timer With {.Interval = 50}
     Public ReadOnly Texts As New List(Of String)
     Public ReadOnly Dialogs As New List(Of Form)
+    ''' <summary>Runs on a dialog of the program's own while it is still shown.</summary>
+    Public OnDialog As Action(Of Form)
 
     Public Sub New(ParamArray answers() As Object)
         For Each answer As Object In answers
@@ -112,6 +114,7 @@ Public Class MessageBoxAnswers
                 ' A dialog of the program's own, such as Help > About: its OK button.
                 Texts.Add(objForm.Text)
                 Dialogs.Add(objForm)
+                If OnDialog IsNot Nothing Then OnDialog(objForm)
                 objForm.AcceptButton.PerformClick()
                 Return
             ElseIf objForm.GetType().Name = "DialogForm" Then

@@ -12,14 +12,17 @@ Public Class WindowTests
         Dim objWelcome As New frmWelcome
         objWelcome.Show()
         Dim objNotice As frmImportantNotice
+        Dim blnCopyright As Boolean
         Using answers As New MessageBoxAnswers()
+            answers.OnDialog = Sub(objForm) blnCopyright = CType(objForm, frmImportantNotice).picCopyright.Image IsNot Nothing
             objWelcome.mnuHelpAbout.PerformClick()
             Assert.Equal({"About BrineDor"}, answers.Texts)
             objNotice = answers.Dialogs.OfType(Of frmImportantNotice).Single()
         End Using
         Assert.Equal("CALTETIX BrineDor", objNotice.lblName.Text)
         Assert.Equal("Version 1.0.0", objNotice.lblVersion.Text)
-        Assert.NotNull(objNotice.picCopyright.Image)
+        Assert.True(blnCopyright)
+        Assert.True(objNotice.IsDisposed)
         Assert.True(objWelcome.Visible)
     End Sub
 
