@@ -367,7 +367,7 @@ Partial Public Class frmMicrowave
 				
 				' 信号レヘ゛ルノ試算
 				
-				If Me.txtSiteA_3.Text <> "" And Me.txtSiteB_3.Text <> "" And Me.txtTX.Text <> "" And Me.txtFreeSpaceLoss.Text <> "" And Me.txtSpan_Att.Text <> "" Then
+				If Me.txtSiteA_3.Text <> "" And Me.txtSiteB_3.Text <> "" And Me.txtTX.Text <> "" And Me.txtFreeSpaceLoss.Text <> "" And Me.txtSpan_Att.Text <> "" And Me.txtTX.Text <> "-" Then
 					
 					' 送信レヘ゛ル=局A送信Ht+局B送信Ht+送信電力-(自由空間損失+回線減衰量)
 					ZenteviaCommon.ProdblSignal_Level = CDbl(Me.txtSiteA_3.Text) + CDbl(Me.txtSiteB_3.Text) + CDbl(Me.txtTX.Text) - (ZenteviaCommon.ProdblSpace_Loss + CDbl(Me.txtSpan_Att.Text))
@@ -525,7 +525,7 @@ Partial Public Class frmMicrowave
 				
 				' 信号レヘ゛ルノ試算
 				
-				If Me.txtSiteA_3.Text <> "" And Me.txtSiteB_3.Text <> "" And Me.txtTX.Text <> "" And Me.txtFreeSpaceLoss.Text <> "" And Me.txtSpan_Att.Text <> "" Then
+				If Me.txtSiteA_3.Text <> "" And Me.txtSiteB_3.Text <> "" And Me.txtTX.Text <> "" And Me.txtFreeSpaceLoss.Text <> "" And Me.txtSpan_Att.Text <> "" And Me.txtTX.Text <> "-" Then
 					
 					' 送信レヘ゛ル=局A送信Ht+局B送信Ht+送信電力-(自由空間損失+回線減衰量)
 					ZenteviaCommon.ProdblSignal_Level = CDbl(Me.txtSiteA_3.Text) + CDbl(Me.txtSiteB_3.Text) + CDbl(Me.txtTX.Text) - (ZenteviaCommon.ProdblSpace_Loss + CDbl(Me.txtSpan_Att.Text))
