@@ -423,7 +423,7 @@ Partial Public Class frmMicrowave
 		If IsNumeric(lblPathNo.Text) Then
 			Dim nIdx As Short
 			For nIdx = 0 To cmbPath.Items.Count - 1
-				If CInt(Strings.LTrim(Strings.Left(VB6.GetItemString(cmbPath, nIdx), 4))) = CInt(lblPathNo.Text) Then
+				If IsNumeric(Strings.LTrim(Strings.Left(VB6.GetItemString(cmbPath, nIdx), 4))) AndAlso CInt(Strings.LTrim(Strings.Left(VB6.GetItemString(cmbPath, nIdx), 4))) = CInt(lblPathNo.Text) Then
 					cmbPath.SelectedIndex = nIdx
 				End If
 			Next 
