@@ -1,3 +1,5 @@
+Imports Mono.Data.Sqlite
+
 ''' <summary>The link calculation of the main window, as a user fills it in.</summary>
 Public Class CalculationTests
     Implements IDisposable
@@ -70,6 +72,44 @@ Public Class CalculationTests
         Assert.Equal("99.99920889", frm.txtOutage_4R.Text)
         Assert.Equal("5 Nines", frm.lblHead_Nine.Text)
     End Sub
+    <Fact>
+    Public Sub LoneMinusSignInTX_OtherFieldsStillTakeInput()
+        Dim frm As frmMicrowave = OpenMainWindow(Nothing)
+        FillLink(frm, "14MHz")
+        frm.txtTX.Text = "-"
+        frm.txtRX.Text = "-80"
+        frm.txtSpan_Att.Text = "4"
+        Assert.Equal("", frm.txtSystemGain.Text)
+        Assert.Equal("", frm.txtSignal_Level.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BandChange_OffersTheModulationsOfTheBandwidthKept()
+        TestSetup.Start()
+        Dim strMaster As String = "Data Source=" & IO.Path.Combine(Common.GetAppPath(), ZenteviaCommon.ProstrMasterDatabaseFile)
+        ' 18GHz offers 64QAM in 28MHz only.
+        Using con As New SqliteConnection(strMaster)
+            con.Open()
+            Using cmd As New SqliteCommand("INSERT INTO SYSTEM (Series, Freq_Band, BandWidth, Modulation, BandWidth_Sort, Modulation_Sort) VALUES ('iZENTEVIA', '18GHz', '28MHz', '64QAM', 3, 4)", con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Try
+            Dim frm As frmMicrowave = OpenMainWindow(Nothing)
+            FillLink(frm, "14MHz")
+            Pick(frm.cmbRF, "18GHz")
+            Assert.Equal("14MHz", frm.cmbCapacity.Text)
+            Assert.Equal({"QPSK", "16QAM", "32QAM"}, frm.cmbModulation.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+        Finally
+            Using con As New SqliteConnection(strMaster)
+                con.Open()
+                Using cmd As New SqliteCommand("DELETE FROM SYSTEM WHERE Modulation = '64QAM'", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        End Try
+    End Sub
+
     <Fact>
     Public Sub OpenNewPathAfterCalculation_AsksToSave_NoClearsTheForm()
         Dim frm As frmMicrowave = OpenMainWindow(Nothing)

@@ -44,6 +44,22 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub OpenAfterAFileThatFailed_OpensTheProject()
+        Dim strFile As String = ProjectWithThreePaths()
+        Dim strBroken As String = SaveTests.NewProjectFile()
+        IO.File.WriteAllText(strBroken, "not a project")
+        Dim objWelcome As New frmWelcome
+        objWelcome.Show()
+        objWelcome.rdoFile1.Checked = True
+        Using answers As New MessageBoxAnswers(strBroken, DialogResult.OK, strFile)
+            objWelcome.btnOK.PerformClick()
+            Assert.Equal({MessageCommon.GetMessageString("ERR002")}, answers.Texts)
+            objWelcome.btnOK.PerformClick()
+        End Using
+        Assert.Equal("ALPHA", Application.OpenForms.OfType(Of frmMicrowave).Single().txtStation_0.Text)
+    End Sub
+
+    <Fact>
     Public Sub MoveWithUnsavedChanges_AsksToSaveFirst()
         Dim frm As frmMicrowave = OpenMainWindow(ProjectWithThreePaths())
         frm.txtStation_1.Text = "ZULU"
