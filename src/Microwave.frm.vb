@@ -20,9 +20,9 @@ Partial Public Class frmMicrowave
     ''' cross-polarization settings.
     ''' </summary>
     Private Sub cmbCapacity_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbCapacity.SelectedIndexChanged
-        ' All work happens only while IsInitializing is True. Otherwise the selection change is
+        ' All work happens only while IsInitialized is True. Otherwise the selection change is
         ' ignored.
-        If IsInitializing Then
+        If IsInitialized Then
 
             Dim IntI As Short
             Dim objItem As System.Collections.IList
@@ -222,7 +222,7 @@ Partial Public Class frmMicrowave
     ''' Refreshes the values that depend on the modulation. The lists themselves are not reloaded.
     ''' </summary>
     Private Sub cmbModulation_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbModulation.SelectedIndexChanged
-        If IsInitializing Then
+        If IsInitialized Then
 
             fintCmbModulation = cmbModulation.SelectedIndex
 
@@ -241,7 +241,7 @@ Partial Public Class frmMicrowave
     ''' other setters and recomputes the free-space loss.
     ''' </summary>
     Private Sub cmbRF_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbRF.SelectedIndexChanged
-        If IsInitializing Then
+        If IsInitialized Then
             Dim IntJ As Short
             Dim objClmn As System.Collections.IList
             Dim objItem As System.Collections.IList

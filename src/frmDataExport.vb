@@ -5,7 +5,7 @@ Public Class frmDataExport
     Private Shared ReadOnly fstrMyClassName As String = "frmDataExport"
 
     '2008/11/17 ADD 改行判定用フラグ
-    Private IsInitializing As Boolean = False
+    Private IsInitialized As Boolean = False
 
 #Region "プロパティ宣言"
     ''' <summary>
@@ -32,7 +32,7 @@ Public Class frmDataExport
 
         '2008/11/17 ADD Start
         'コンポーネント作成終了時に改行判断用フラグを立てる
-        Me.IsInitializing = True
+        Me.IsInitialized = True
         '2008/11/17 ADD End
     End Sub
 
@@ -43,7 +43,7 @@ Public Class frmDataExport
     Private Sub chkSelectAll_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSelectAll.CheckStateChanged
         '2008/11/17 ADD Start
         'コンポーネント作成終了時のみ実行
-        If Me.IsInitializing Then
+        If Me.IsInitialized Then
             '2008/11/17 ADD End
             Dim i As Integer
             For i = 0 To lstPath.Items.Count - 1

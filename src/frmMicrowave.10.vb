@@ -9,7 +9,7 @@ Partial Public Class frmMicrowave
 	Private Sub optRX_CheckedChanged(ByVal Index As Short)
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		If Not IsBlank(W_valRX_Threshold(Index)) Then
@@ -66,7 +66,7 @@ Partial Public Class frmMicrowave
 		Dim strMsg As String = String.Empty
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		Dim intRC As Short
@@ -125,7 +125,7 @@ Partial Public Class frmMicrowave
 	Private Sub txtRX_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtRX.TextChanged
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		Dim strMsg As String = String.Empty 'メッセージ
@@ -180,7 +180,7 @@ Partial Public Class frmMicrowave
 	Private Sub txtSpan_Att_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSpan_Att.TextChanged
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		Dim strMsg As String = String.Empty 'メッセージ
@@ -222,7 +222,7 @@ Partial Public Class frmMicrowave
 	Private Sub txtFreeSpaceLoss_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtFreeSpaceLoss.TextChanged
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		lblFlag.Text = "T"
@@ -244,7 +244,7 @@ Partial Public Class frmMicrowave
 	Private Sub txtSignal_Level_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSignal_Level.TextChanged
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		lblFlag.Text = "T"
@@ -268,7 +268,7 @@ Partial Public Class frmMicrowave
 	Private Sub txtMargin_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtMargin.TextChanged
 		
 		'        S 2008/07/03 ***********************************************
-		If IsInitializing = False Then Exit Sub
+		If IsInitialized = False Then Exit Sub
 		'        M 2008/07/03 ***********************************************
 		
 		lblFlag.Text = "T"

@@ -226,8 +226,8 @@ Partial Public Class frmMicrowave
     ''' <remarks></remarks>
     Private Sub txtXPIC_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtXPIC.TextChanged
         '2015/12/03 XPIC項目に入力した値のチェック追加 start ----------------------------------------->>>>
-        If IsInitializing Then
-            ' Validation and the hand-off to ProobjXPIC run only while IsInitializing is True. Any
+        If IsInitialized Then
+            ' Validation and the hand-off to ProobjXPIC run only while IsInitialized is True. Any
             ' other text change, including one made by blnXPIC_factor_Set, is ignored here.
             Dim W_intXPICResult As Short
             Dim W_strXPICCheck As String = String.Empty
@@ -343,7 +343,7 @@ Partial Public Class frmMicrowave
                 objRs.MoveNext()
 
             Loop
-            ' Writing Text raises txtXPIC_TextChanged. While IsInitializing is True, that handler
+            ' Writing Text raises txtXPIC_TextChanged. While IsInitialized is True, that handler
             ' re-validates the looked-up value and assigns ProobjXPIC again.
             txtXPIC.Text = Common.NullChange(ProobjXPIC)
             Common.ExecuteObjectClosing(objRs)

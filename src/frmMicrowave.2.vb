@@ -40,7 +40,7 @@ Partial Public Class frmMicrowave
     ''' Stays False while InitializeComponent runs, so any handler fired by the designer's initial
     ''' values sees False. The constructor sets it True only after every control exists.
     ''' </summary>
-    Private IsInitializing As Boolean = False
+    Private IsInitialized As Boolean = False
 
     ''' <summary>
     ''' InitializeComponent must run first, because the control fields below are Nothing until it
@@ -49,7 +49,7 @@ Partial Public Class frmMicrowave
     Public Sub New()
         MyBase.New()
         Me.InitializeComponent()
-        Me.IsInitializing = True
+        Me.IsInitialized = True
     End Sub
 
     ''' <summary>

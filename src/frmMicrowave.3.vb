@@ -31,12 +31,12 @@ Partial Public Class frmMicrowave
 
     '----Modify Start 2010/8/10 F7ショートカット対応---
     '初期化中かどうかのフラグ
-    Public Property ProIsInitializing() As Boolean
+    Public Property ProIsInitialized() As Boolean
         Set(value As Boolean)
-            IsInitializing = value
+            IsInitialized = value
         End Set
         Get
-            Return IsInitializing
+            Return IsInitialized
         End Get
     End Property
     '----Modify End 2010/8/10 F7ショートカット対応-----

@@ -313,8 +313,8 @@ Partial Public Class frmMicrowave
 	'備考:
 	'************************************************************************************************
 	Private Sub cmbPath_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPath.SelectedIndexChanged
-		' The body runs only while IsInitializing is True.
-		If IsInitializing Then
+		' The body runs only while IsInitialized is True.
+		If IsInitialized Then
 			Dim iPath_No As Short
 			Dim strMsg As String
 			
@@ -444,7 +444,7 @@ Partial Public Class frmMicrowave
 	'************************************************************************************************
 	Private Sub cmbCapacity_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbCapacity.Leave
 		' XPIC settings are recomputed whenever focus leaves the Capacity combo.
-		If IsInitializing Then
+		If IsInitialized Then
 			Call txtXPIC_Setting()
 		End If
 	End Sub
@@ -459,7 +459,7 @@ Partial Public Class frmMicrowave
 	'備考:
 	'************************************************************************************************
 	Private Sub tabMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabMain.SelectedIndexChanged
-		If IsInitializing Then
+		If IsInitialized Then
 			' The Static is initialized only on the first call, and it keeps its value across
 			' calls.
 			Static pintBeforeIndex As Short = tabMain.SelectedIndex

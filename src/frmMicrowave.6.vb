@@ -91,9 +91,9 @@ Partial Public Class frmMicrowave
 
     Private Sub optCrossPol_0_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optCrossPol_0.CheckedChanged
 
-        ' These handlers act only while IsInitializing is True. When it is False, a change of
+        ' These handlers act only while IsInitialized is True. When it is False, a change of
         ' option is ignored here.
-        If IsInitializing = True Then
+        If IsInitialized = True Then
 
             Me.txtCrossPol.Text = ProobjHigh_XPD
 
@@ -127,7 +127,7 @@ Partial Public Class frmMicrowave
 
     Private Sub optCrossPol_1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optCrossPol_1.CheckedChanged
 
-        If IsInitializing = True Then
+        If IsInitialized = True Then
 
             ' This is the same as the other option, but it uses ProobjNomal_XPD.
             Me.txtCrossPol.Text = ProobjNomal_XPD
@@ -158,8 +158,8 @@ Partial Public Class frmMicrowave
     Private Sub OptionMonth_0_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptionMonth_0.CheckedChanged
 
         ' FrameMonth.Tag holds the number of the chosen month option, from 0 to 3. It is updated
-        ' only while IsInitializing is True.
-        If IsInitializing = True Then
+        ' only while IsInitialized is True.
+        If IsInitialized = True Then
 
             Me.FrameMonth.Tag = 0
 
@@ -173,7 +173,7 @@ Partial Public Class frmMicrowave
 
     Private Sub OptionMonth_1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptionMonth_1.CheckedChanged
 
-        If IsInitializing = True Then
+        If IsInitialized = True Then
 
             Me.FrameMonth.Tag = 1
 
@@ -187,7 +187,7 @@ Partial Public Class frmMicrowave
 
     Private Sub OptionMonth_2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptionMonth_2.CheckedChanged
 
-        If IsInitializing = True Then
+        If IsInitialized = True Then
 
             Me.FrameMonth.Tag = 2
 
@@ -201,7 +201,7 @@ Partial Public Class frmMicrowave
 
     Private Sub OptionMonth_3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptionMonth_3.CheckedChanged
 
-        If IsInitializing = True Then
+        If IsInitialized = True Then
 
             Me.FrameMonth.Tag = 3
 
@@ -216,7 +216,7 @@ Partial Public Class frmMicrowave
     '--- 2004/7/13 修正 ---
     Private Sub cmbSeries_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbSeries.SelectedIndexChanged
 
-        If IsInitializing = True Then
+        If IsInitialized = True Then
 
             '選択されたシリーズのインデックス
             Dim intCurrentCmbSeriesIndex As Integer = Me.cmbSeries.SelectedIndex

@@ -14,8 +14,8 @@ Partial Public Class frmMicrowave
 	'  　=========================================================================================
 	Private Sub cmbMode_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbMode.SelectedIndexChanged
 
-		' The handlers in this form do their work only while IsInitializing is True.
-		If IsInitializing = True Then
+		' The handlers in this form do their work only while IsInitialized is True.
+		If IsInitialized = True Then
 
 			' lblFlag_Change is called directly after setting the text, and every input change
 			' here repeats this pair.
@@ -90,7 +90,7 @@ Partial Public Class frmMicrowave
 	'***************************************************************************'
 	Private Sub optLength_0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optLength_0.CheckedChanged
 
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 
 			' Both stored coordinate values are dropped on every switch of distance mode.
 			ProobjLatitude_Value = Nothing
@@ -155,7 +155,7 @@ Partial Public Class frmMicrowave
 
 	Private Sub optLength_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optLength_1.CheckedChanged
 
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			ProobjLatitude_Value = Nothing
 			ProobjLongitude_Value = Nothing
 
@@ -241,7 +241,7 @@ Partial Public Class frmMicrowave
 		Dim intRet As Short
 		Dim strlongitude As String
 
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 
 			lblFlag.Text = "T"  'ﾌﾗｸﾞﾁｪｯｸ用 2004/11/24 追加
 			lblFlag_Change()
@@ -296,7 +296,7 @@ Partial Public Class frmMicrowave
 		Dim dblDistance As Double
 		Dim strlongitude As String
 
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 
 			lblFlag.Text = "T"  'ﾌﾗｸﾞﾁｪｯｸ用 2004/11/24 追加
 			lblFlag_Change()
@@ -367,7 +367,7 @@ Partial Public Class frmMicrowave
 		'経度の（度）
 
 		'初期設定
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			strLongitude = String.Empty
 
 			' Both station strings are emptied on every call and rebuilt only from parts that

@@ -16,7 +16,7 @@ Partial Public Class frmMicrowave
 		
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			' Every edit on this form sets lblFlag to "T" and calls lblFlag_Change, even when the
 			' input is then rejected.
@@ -81,7 +81,7 @@ Partial Public Class frmMicrowave
 		Dim dblLength As Double
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			lblFlag.Text = "T"
 			Call lblFlag_Change()
@@ -115,7 +115,7 @@ Partial Public Class frmMicrowave
 		Dim intFlag As Short
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			typMsg = String.Empty
 			' Both latitude strings are cleared first and rebuilt only when every field passes, so
@@ -356,7 +356,7 @@ Partial Public Class frmMicrowave
 		Dim dblLength As Double
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			' Seconds are normalised to two decimals when the field is left. For example, "5.5"
 			' becomes "05.50" with "##00.00".
@@ -419,7 +419,7 @@ Partial Public Class frmMicrowave
 	Private Sub optLatitude_CheckedChanged(ByVal Index As Short)
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			' The zone value is set only while optLength_1 is checked. Indexes 0, 1 and 2 map to
 			' 0, 3 and 7, and ProobjLatitude is set to 45 for all three.
@@ -456,7 +456,7 @@ Partial Public Class frmMicrowave
 		Dim intReturn As Short
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			typMsg = String.Empty
 			' The loss is cleared before validation, so a rejected length leaves it empty and
@@ -488,7 +488,7 @@ Partial Public Class frmMicrowave
 	End Sub
 	
 	Private Sub optSize_CheckedChanged(ByVal Index As Short)
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			lblFlag.Text = "T"
 			Call lblFlag_Change()
@@ -520,7 +520,7 @@ Partial Public Class frmMicrowave
 	End Sub
 	
 	Private Sub optType_CheckedChanged(ByVal Index As Short)
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			Call pblnTerrain_Set(Me)
 			
@@ -542,7 +542,7 @@ Partial Public Class frmMicrowave
 	''' Reads the C_Lon factor for the selected region from ARIA_INFO in the local database.
 	''' </summary>
 	Private Sub optAria_CheckedChanged(ByVal Index As Short)
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			Dim typSQL As String
 			Dim objRecordset As DAO.Recordset
@@ -612,7 +612,7 @@ Partial Public Class frmMicrowave
 		Dim typMsg As String
 		
 		
-		If IsInitializing = True Then
+		If IsInitialized = True Then
 			
 			' The message is fetched on every keystroke, even when no forbidden character is
 			' present.

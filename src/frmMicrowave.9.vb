@@ -8,11 +8,11 @@ Partial Public Class frmMicrowave
 	''' <summary>
 	''' Rejects station names that contain a double quote, single quote or comma by showing ERR011
 	''' and clearing the box. Index 0 checks txtStation_0 and 1 checks txtStation_1; any other value
-	''' only sets the flag. Nothing happens unless IsInitializing is True.
+	''' only sets the flag. Nothing happens unless IsInitialized is True.
 	''' </summary>
 	Private Sub txtStation_TextChanged(ByVal Index As Short)
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' エラーメッセージ退避
 			Dim strMsg As String
@@ -80,7 +80,7 @@ Partial Public Class frmMicrowave
 		
 		' 半径
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Dim strMsg As String = String.Empty
 			Dim intFunction_Retn As Short
@@ -117,7 +117,7 @@ Partial Public Class frmMicrowave
 		
 		' 分離数
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Dim strMsg As String = String.Empty
 			Dim intFunction_Retn As Short
@@ -151,7 +151,7 @@ Partial Public Class frmMicrowave
 	
 	Private Sub optRainZone_0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optRainZone_0.CheckedChanged
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' ラジオボタ゛ンカ゛クリックサレタトキ
 			Me.txtIntensity.Text = ""
@@ -173,7 +173,7 @@ Partial Public Class frmMicrowave
 	
 	Private Sub optRainZone_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optRainZone_1.CheckedChanged
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' ラシ゛オホ゛タンカ゛クリックサレタトキ
 			Me.txtIntensity.Text = ""
@@ -197,7 +197,7 @@ Partial Public Class frmMicrowave
 	
 	Private Sub cmbZone_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbZone.SelectedIndexChanged
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			If Me.cmbZone.Text = "" Then
 				
@@ -220,7 +220,7 @@ Partial Public Class frmMicrowave
 		
 		' 回う゛強度
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Dim strMsg As String = String.Empty
 			Dim intFunction_Retn As Short
@@ -256,12 +256,12 @@ Partial Public Class frmMicrowave
 	
 	''' <summary>
 	''' Validates one of the five Site-A boxes selected by Index, then refreshes the terrain profile
-	''' and signal level. Only runs while IsInitializing is True.
+	''' and signal level. Only runs while IsInitialized is True.
 	''' </summary>
 	Private Sub txtSiteA_TextChanged(ByVal Index As Short)
 		' Site-Aデ゛ータイカ゛ウ
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Dim intFunction_Retn As Short
 			Dim strMsg As String = String.Empty
@@ -422,7 +422,7 @@ Partial Public Class frmMicrowave
 	''' </summary>
 	Private Sub txtSiteB_TextChanged(ByVal Index As Short)
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Dim intFunction_Retn As Short
 			Dim strMsg As String = String.Empty
@@ -575,7 +575,7 @@ Partial Public Class frmMicrowave
 		
 		Dim intIndex As Short
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' 処理モート゛カ゛「テ゛ータイカ゛ウ」の時は実行しない
 			
@@ -641,7 +641,7 @@ Partial Public Class frmMicrowave
 		
 		Dim intIndex As Short
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' 処理モート゛カ゛「テ゛ータイカ゛ウ」の時は実行しない
 			
@@ -698,7 +698,7 @@ Partial Public Class frmMicrowave
 		
 		Dim intIndex As Short
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' 処理モート゛カ゛「テ゛ータイカ゛ウ」の時は実行しない
 			
@@ -719,7 +719,7 @@ Partial Public Class frmMicrowave
 		
 		Dim intIndex As Short
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			' 処理モート゛カ゛「テ゛ータイカ゛ウ」の時は実行しない
 			
@@ -743,7 +743,7 @@ Partial Public Class frmMicrowave
 		
 		' 処理モート゛カ゛「テ゛ータイカ゛ウ」の時は実行しない
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Me.lblFlag.Text = "T"
 			
@@ -760,7 +760,7 @@ Partial Public Class frmMicrowave
 		
 		' 処理モート゛カ゛「テ゛ータイカ゛ウ」の時は実行しない
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			Me.lblFlag.Text = "T"
 			
@@ -780,7 +780,7 @@ Partial Public Class frmMicrowave
 	''' </summary>
 	Private Sub optTX_CheckedChanged(ByVal Index As Short)
 		
-		If Me.IsInitializing = True Then
+		If Me.IsInitialized = True Then
 			
 			If Common.IsBlank(W_valTX_Power(Index)) = False Then
 				Me.txtTX.Text = W_valTX_Power(Index).ToString()

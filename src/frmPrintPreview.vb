@@ -11,7 +11,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Public Class frmPrintPreview
 	Inherits BrineDor.FormBase
 	
-	Private IsInitializing As Boolean = False
+	Private IsInitialized As Boolean = False
 	Private frmMainForm As frmMicrowave
 
 	''' <summary>
@@ -28,7 +28,7 @@ Public Class frmPrintPreview
         Me.InitializeComponent()
         ' Set only after InitializeComponent, so check-state changes raised while the designer
         ' code runs leave the list alone.
-        Me.IsInitializing = True
+        Me.IsInitialized = True
     End Sub
 
 	''' <summary>
@@ -47,7 +47,7 @@ Public Class frmPrintPreview
 	Private Sub chkSelectAll_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSelectAll.CheckStateChanged
 		
         ' Unchecking Select All deselects every entry, including entries picked by hand.
-        If Me.IsInitializing = True Then
+        If Me.IsInitialized = True Then
 
             Dim bolFlag As Boolean
             Dim lngIndex As Integer
