@@ -112,11 +112,11 @@ Partial Public Class frmMicrowave
 				Me.fintCmbSeriesIndex = -1
 			Else
 				Dim i As Integer
-				Dim blnFlag As Integer
+				Dim intSeriesIndex As Integer
 				Dim objItem As Object
 				
-				' blnFlag is an Integer holding the matched list index, or -1 when no key matches.
-				blnFlag = -1
+				' intSeriesIndex holds the matched list index, or -1 when no key matches.
+				intSeriesIndex = -1
 				
 				For i = 0 To Me.cmbSeries.Items.Count - 1
 					objItem = Me.cmbSeries.Items.Item(i)
@@ -125,7 +125,7 @@ Partial Public Class frmMicrowave
 						' key whose text is "3" but not "03". Only DictionaryEntry items take
 						' part, and any other item type is skipped. The first match wins.
 						If CType(objItem, System.Collections.DictionaryEntry).Key.ToString() = objRec.Fields("Series").Value.ToString() Then
-							blnFlag = i
+							intSeriesIndex = i
 							Exit For
 						End If
 					End If
@@ -133,12 +133,12 @@ Partial Public Class frmMicrowave
                 ' The form field is set before SetSeriesList runs, and the combo selection only
                 ' after it. Any code that reads fintCmbSeriesIndex during that call therefore
                 ' already sees this path's series. Keep the three steps in this order.
-                fintCmbSeriesIndex = blnFlag
+                fintCmbSeriesIndex = intSeriesIndex
                 Call SetSeriesList()
-                Me.cmbSeries.SelectedIndex = blnFlag
+                Me.cmbSeries.SelectedIndex = intSeriesIndex
 				' ProstrSeries_Index holds the list index as text. It is "-1" when no key matched,
 				' but an empty string when Series was blank.
-				ProstrSeries_Index = blnFlag.ToString()
+				ProstrSeries_Index = intSeriesIndex.ToString()
 			End If
 			
 			If Common.IsBlank(objRec.Fields("Freq_Band").Value) Then
