@@ -31,7 +31,7 @@ Partial Public Class frmMicrowave
 
             Dim objPreMod As DAO.Recordset = Nothing
             Dim strPreModSQL As String
-            Dim objOdbcDatabase As DAO.QueryDef = Nothing
+            Dim objPreModQD As DAO.QueryDef = Nothing
             Dim blnFound As Boolean
             Dim strModItem As String
 
@@ -56,7 +56,7 @@ Partial Public Class frmMicrowave
                     Exit Sub
                 End If
 
-                objOdbcDatabase = ProobjDB.CreateQueryDef("")
+                objPreModQD = ProobjDB.CreateQueryDef("")
 
                 strPreModSQL = "SELECT Modulation FROM SYSTEM"
                 ' Each series key from 0 to 13 selects one Series value in SYSTEM. A new series
@@ -101,9 +101,9 @@ Partial Public Class frmMicrowave
                 ' 3.
                 strPreModSQL = strPreModSQL & " ORDER BY Modulation_Sort desc"
 
-                objOdbcDatabase.SQL = strPreModSQL
-                objOdbcDatabase.ReturnsRecords = True
-                objPreMod = objOdbcDatabase.OpenRecordset
+                objPreModQD.SQL = strPreModSQL
+                objPreModQD.ReturnsRecords = True
+                objPreMod = objPreModQD.OpenRecordset
 
                 ' The current modulation is kept as text because clearing the selection and data
                 ' source below loses it.
@@ -141,7 +141,7 @@ Partial Public Class frmMicrowave
 
                 ' The recordset and query are closed before the recalculations below.
                 ExecuteObjectClosing(objPreMod)
-                ExecuteObjectClosing(objOdbcDatabase)
+                ExecuteObjectClosing(objPreModQD)
 
                 ' These run only after the list is rebuilt and the earlier modulation restored or
                 ' cleared.
@@ -207,11 +207,11 @@ Partial Public Class frmMicrowave
             Catch ex As OriginalException
                 ' Errors are logged and not rethrown, so the lists stay as far as the reload got.
                 ExecuteObjectClosing(objPreMod)
-                ExecuteObjectClosing(objOdbcDatabase)
+                ExecuteObjectClosing(objPreModQD)
                 WriteErrLog(fstrMyClassName, "cmbCapacity_SelectedIndexChanged", ex.Message, ex)
             Catch ex As Exception
                 ExecuteObjectClosing(objPreMod)
-                ExecuteObjectClosing(objOdbcDatabase)
+                ExecuteObjectClosing(objPreModQD)
                 WriteErrLog(fstrMyClassName, "cmbCapacity_SelectedIndexChanged", ex.Message, ex)
             End Try
 
@@ -253,8 +253,8 @@ Partial Public Class frmMicrowave
             Dim objPreMod As DAO.Recordset = Nothing
             Dim strPreBwSQL As String
             Dim strPreModSQL As String
-            Dim objOdbcDatabase As DAO.QueryDef = Nothing
-            Dim objOdbcDatabase2 As DAO.QueryDef = Nothing
+            Dim objPreBwQD As DAO.QueryDef = Nothing
+            Dim objPreModQD As DAO.QueryDef = Nothing
             Dim blnFound As Boolean
 
             blnFound = False
@@ -273,8 +273,8 @@ Partial Public Class frmMicrowave
                     Exit Sub
                 End If
 
-                objOdbcDatabase = ProobjDB.CreateQueryDef("")
-                objOdbcDatabase2 = ProobjDB.CreateQueryDef("")
+                objPreBwQD = ProobjDB.CreateQueryDef("")
+                objPreModQD = ProobjDB.CreateQueryDef("")
 
                 strPreBwSQL = ""
                 strPreModSQL = ""
@@ -348,13 +348,13 @@ Partial Public Class frmMicrowave
                 strPreBwSQL = strPreBwSQL & " ORDER BY key1 desc"
                 strPreModSQL = strPreModSQL & " ORDER BY key1 desc"
 
-                objOdbcDatabase.SQL = strPreBwSQL
-                objOdbcDatabase.ReturnsRecords = True
-                objPreBW = objOdbcDatabase.OpenRecordset
+                objPreBwQD.SQL = strPreBwSQL
+                objPreBwQD.ReturnsRecords = True
+                objPreBW = objPreBwQD.OpenRecordset
 
-                objOdbcDatabase2.SQL = strPreModSQL
-                objOdbcDatabase2.ReturnsRecords = True
-                objPreMod = objOdbcDatabase2.OpenRecordset
+                objPreModQD.SQL = strPreModSQL
+                objPreModQD.ReturnsRecords = True
+                objPreMod = objPreModQD.OpenRecordset
 
                 ' Both previous selections are saved before the data sources are dropped, because
                 ' clearing them loses the selection.
@@ -421,9 +421,9 @@ Partial Public Class frmMicrowave
 
                 ' Both recordsets and queries are closed before the recalculations below.
                 ExecuteObjectClosing(objPreBW)
-                ExecuteObjectClosing(objOdbcDatabase)
+                ExecuteObjectClosing(objPreBwQD)
                 ExecuteObjectClosing(objPreMod)
-                ExecuteObjectClosing(objOdbcDatabase2)
+                ExecuteObjectClosing(objPreModQD)
 
                 ' blnDiameter_Set runs only on a band change, not on capacity or modulation
                 ' changes.
@@ -479,15 +479,15 @@ Partial Public Class frmMicrowave
             Catch ex As OriginalException
                 ' Errors are logged and not rethrown, so either list may stay partly rebuilt.
                 ExecuteObjectClosing(objPreBW)
-                ExecuteObjectClosing(objOdbcDatabase)
+                ExecuteObjectClosing(objPreBwQD)
                 ExecuteObjectClosing(objPreMod)
-                ExecuteObjectClosing(objOdbcDatabase2)
+                ExecuteObjectClosing(objPreModQD)
                 WriteErrLog(fstrMyClassName, "cmbRF_SelectedIndexChanged", ex.Message, ex)
             Catch ex As Exception
                 ExecuteObjectClosing(objPreBW)
-                ExecuteObjectClosing(objOdbcDatabase)
+                ExecuteObjectClosing(objPreBwQD)
                 ExecuteObjectClosing(objPreMod)
-                ExecuteObjectClosing(objOdbcDatabase2)
+                ExecuteObjectClosing(objPreModQD)
                 WriteErrLog(fstrMyClassName, "cmbRF_SelectedIndexChanged", ex.Message, ex)
             End Try
         End If
