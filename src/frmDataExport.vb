@@ -296,7 +296,7 @@ Public Class frmDataExport
         ' 「Obstacle Clearance Angle θ(mrad)」,「Latitude(deg)」,「Longitude Area」,「Values of Climatic Variables horizontal m(%)」,
         ' 「Values of Climatic Variables diagonal 45 m(%)」,「Values of Climatic Variables vertical 90 m(%)」,「Polarization」,「50km by tandem link of two radios in Rx Level in dBm」）
         '********************************************************************************
-        Dim WS As DAO.Database = Nothing
+        Dim objDB As DAO.Database = Nothing
         ' These are declared Nothing so that the Catch blocks can release whatever was opened
         ' before the failure.
         Dim qdfData As DAO.QueryDef = Nothing
@@ -705,9 +705,9 @@ Public Class frmDataExport
             Else
 
                 'DBオープン
-                WS = ZenteviaCommon.ProobjWS.OpenDatabase(ZenteviaCommon.ProstrProjectFile)
+                objDB = ZenteviaCommon.ProobjWS.OpenDatabase(ZenteviaCommon.ProstrProjectFile)
 
-                qdfData = WS.CreateQueryDef()
+                qdfData = objDB.CreateQueryDef()
 
                 ' Station_Name is passed as a DAO parameter rather than joined into the SQL text.
                 strSQL = "PARAMETERS prmStationName Text; SELECT * FROM T_PATH WHERE Station_Name = prmStationName"
@@ -1103,7 +1103,7 @@ Public Class frmDataExport
 
                 ' This closes the project database opened for this single row. Each selected saved
                 ' path opens and closes it again.
-                WS.Close()
+                objDB.Close()
 
                 '変数開放
                 'レコードセット
@@ -1111,12 +1111,12 @@ Public Class frmDataExport
                 'クエリ定義
                 qdfData = Nothing
                 'データベースのクローズ
-                WS = Nothing
+                objDB = Nothing
 
                 'オブジェクト開放
                 Common.ExecuteObjectClosing(rsData)
                 Common.ExecuteObjectClosing(qdfData)
-                Common.ExecuteObjectClosing(WS)
+                Common.ExecuteObjectClosing(objDB)
 
                 'Add 14/10/2011 START
                 rs.Close()
@@ -1138,7 +1138,7 @@ Public Class frmDataExport
             'クエリ定義
             Common.ExecuteObjectClosing(qdfData)
             'データベースのクローズ
-            Common.ExecuteObjectClosing(WS)
+            Common.ExecuteObjectClosing(objDB)
 
             'Add 14/10/2011 START
             'レコードセット
@@ -1158,7 +1158,7 @@ Public Class frmDataExport
             'クエリ定義
             Common.ExecuteObjectClosing(qdfData)
             'データベースのクローズ
-            Common.ExecuteObjectClosing(WS)
+            Common.ExecuteObjectClosing(objDB)
 
             'Add 14/10/2011 START
             'レコードセット
@@ -1179,7 +1179,7 @@ Public Class frmDataExport
         Dim strQuery As String
         Dim SortArray() As Object = {}
         Dim swap As Object
-        Dim WS As DAO.Database
+        Dim objDB As DAO.Database
         Dim qd As DAO.QueryDef
         Dim rs As DAO.Recordset
 
@@ -1195,9 +1195,9 @@ Public Class frmDataExport
             If ZenteviaCommon.ProstrProjectFile <> "" Then
                 '--------------------------------------------------
                 'DBオープン
-                WS = ZenteviaCommon.ProobjWS.OpenDatabase(ZenteviaCommon.ProstrProjectFile)
+                objDB = ZenteviaCommon.ProobjWS.OpenDatabase(ZenteviaCommon.ProstrProjectFile)
 
-                qd = WS.CreateQueryDef
+                qd = objDB.CreateQueryDef
 
                 If IsNumeric(frmMainForm.lblPathNo.Text) Then
                     ' The current Path_No is left out of the query because the current path is
@@ -1238,7 +1238,7 @@ Public Class frmDataExport
                 rs.Close()
                 qd.Close()
 
-                WS.Close()
+                objDB.Close()
             End If
 
 
