@@ -61,33 +61,33 @@ Partial Public Class frmMicrowave
                 strPreModSQL = "SELECT Modulation FROM SYSTEM"
                 ' Each series key from 0 to 13 selects one Series value in SYSTEM. A new series
                 ' needs a branch here and in cmbRF_SelectedIndexChanged.
-                If CInt(cmbSeries.SelectedItem.Key) = 0 Then
+                If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 1 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_PLUS Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA+' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 2 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA Mx' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 3 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 4 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO Compact' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 5 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO HP' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 6 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO HP AMR' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 7 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 8 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'eZENTEVIA' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 9 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_SX Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA SX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 10 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_EX Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA EX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 11 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_AX Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA AX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 12 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_iX Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA iX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 13 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_VR Then
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA VR' AND "
                 Else
                     cmbSeries.SelectedIndex = 0
@@ -156,10 +156,10 @@ Partial Public Class frmMicrowave
                     ' Keys 0 and 8 always force option 1 and disable option 0. Keys 6 and 7 allow
                     ' option 0 only for the five CCDP bandwidths listed, matched by exact text.
                     ' Other series leave the buttons as they were.
-                    If CInt(cmbSeries.SelectedItem.Key) = 0 Then
+                    If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
                         optCrossPol_0.Enabled = False
                         optCrossPol_1.Checked = True
-                    ElseIf CInt(cmbSeries.SelectedItem.Key) = 6 Then
+                    ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
                         If cmbCapacity.Text = "7MHz CCDP" Or cmbCapacity.Text = "14MHz CCDP" Or cmbCapacity.Text = "28MHz CCDP" Or cmbCapacity.Text = "40MHz CCDP" Or cmbCapacity.Text = "56MHz CCDP" Then
                             optCrossPol_0.Enabled = True
                             optCrossPol_0.Checked = True
@@ -167,7 +167,7 @@ Partial Public Class frmMicrowave
                             optCrossPol_0.Enabled = False
                             optCrossPol_1.Checked = True
                         End If
-                    ElseIf CInt(cmbSeries.SelectedItem.Key) = 7 Then
+                    ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then
                         If cmbCapacity.Text = "7MHz CCDP" Or cmbCapacity.Text = "14MHz CCDP" Or cmbCapacity.Text = "28MHz CCDP" Or cmbCapacity.Text = "40MHz CCDP" Or cmbCapacity.Text = "56MHz CCDP" Then
                             optCrossPol_0.Enabled = True
                             optCrossPol_0.Checked = True
@@ -175,7 +175,7 @@ Partial Public Class frmMicrowave
                             optCrossPol_0.Enabled = False
                             optCrossPol_1.Checked = True
                         End If
-                    ElseIf CInt(cmbSeries.SelectedItem.Key) = 8 Then
+                    ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then
                         optCrossPol_0.Enabled = False
                         optCrossPol_1.Checked = True
                     End If
@@ -291,46 +291,46 @@ Partial Public Class frmMicrowave
                 strPreModSQL = strPreModSQL & "SELECT Modulation ,min(Modulation_Sort)" & " AS key1" & " FROM SYSTEM"
 
 
-                If CInt(cmbSeries.SelectedItem.Key) = 0 Then
+                If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 1 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_PLUS Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA+' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA+' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 2 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA Mx' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA Mx' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 3 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA NEO' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 4 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA NEO Compact' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO Compact' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 5 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA NEO HP' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO HP' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 6 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'ZENTEVIA NEO HP AMR' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'ZENTEVIA NEO HP AMR' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 7 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'iZENTEVIA' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 8 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'eZENTEVIA' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'eZENTEVIA' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 9 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_SX Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'iZENTEVIA SX' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA SX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 10 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_EX Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'iZENTEVIA EX' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA EX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 11 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_AX Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'iZENTEVIA AX' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA AX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 12 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_iX Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'iZENTEVIA iX' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA iX' AND "
-                ElseIf CInt(cmbSeries.SelectedItem.Key) = 13 Then
+                ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_VR Then
                     strPreBwSQL = strPreBwSQL & " WHERE Series = 'iZENTEVIA VR' AND "
                     strPreModSQL = strPreModSQL & " WHERE Series = 'iZENTEVIA VR' AND "
                 Else
@@ -451,10 +451,10 @@ Partial Public Class frmMicrowave
                 ' cmbCapacity_SelectedIndexChanged. The cross-polarization text and XPDo are not
                 ' refreshed here.
                 If cmbSeries.SelectedIndex <> -1 Then
-                    If CInt(cmbSeries.SelectedItem.Key) = 0 Then
+                    If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
                         optCrossPol_0.Enabled = False
                         optCrossPol_1.Checked = True
-                    ElseIf CInt(cmbSeries.SelectedItem.Key) = 6 Then
+                    ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
                         If cmbCapacity.Text = "7MHz CCDP" Or cmbCapacity.Text = "14MHz CCDP" Or cmbCapacity.Text = "28MHz CCDP" Or cmbCapacity.Text = "40MHz CCDP" Or cmbCapacity.Text = "56MHz CCDP" Then
                             optCrossPol_0.Enabled = True
                             optCrossPol_0.Checked = True
@@ -462,7 +462,7 @@ Partial Public Class frmMicrowave
                             optCrossPol_0.Enabled = False
                             optCrossPol_1.Checked = True
                         End If
-                    ElseIf CInt(cmbSeries.SelectedItem.Key) = 7 Then
+                    ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then
                         If cmbCapacity.Text = "7MHz CCDP" Or cmbCapacity.Text = "14MHz CCDP" Or cmbCapacity.Text = "28MHz CCDP" Or cmbCapacity.Text = "40MHz CCDP" Or cmbCapacity.Text = "56MHz CCDP" Then
                             optCrossPol_0.Enabled = True
                             optCrossPol_0.Checked = True
@@ -470,7 +470,7 @@ Partial Public Class frmMicrowave
                             optCrossPol_0.Enabled = False
                             optCrossPol_1.Checked = True
                         End If
-                    ElseIf CInt(cmbSeries.SelectedItem.Key) = 8 Then
+                    ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then
                         optCrossPol_0.Enabled = False
                         optCrossPol_1.Checked = True
                     End If

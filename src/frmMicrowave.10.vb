@@ -17,13 +17,13 @@ Partial Public Class frmMicrowave
 			' For series keys 2 and 4 with optTX_1 checked, the threshold comes from the slot two
 			' places higher. optRX_0 reads slot 2 and optRX_1 reads slot 3, so W_valRX_Threshold
 			' needs at least Index + 3 entries here.
-			If CInt(cmbSeries.SelectedItem.Key) = 2 And optTX_1.Checked = True Then 'ZENTEVIA Mx HSB 
+			If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx And optTX_1.Checked = True Then 'ZENTEVIA Mx HSB 
 				If Not IsBlank(W_valRX_Threshold(Index + 2)) Then
 					txtRX.Text = W_valRX_Threshold(Index + 2).ToString()
 				Else
 					txtRX.Text = ""
 				End If
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 4 And optTX_1.Checked = True Then 'ZENTEVIA NEO Compact HSB 
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT And optTX_1.Checked = True Then 'ZENTEVIA NEO Compact HSB 
 				If Not IsBlank(W_valRX_Threshold(Index + 2)) Then
 					txtRX.Text = W_valRX_Threshold(Index + 2).ToString()
 				Else
@@ -38,9 +38,9 @@ Partial Public Class frmMicrowave
 			' The shifted slot is still used for keys 2 and 4 when slot Index is blank. Every
 			' other case leaves the threshold empty.
 			If Not IsBlank(W_valRX_Threshold(Index + 2)) Then
-				If CInt(cmbSeries.SelectedItem.Key) = 2 And optTX_1.Checked = True Then 'ZENTEVIA Mx HSB 
+				If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx And optTX_1.Checked = True Then 'ZENTEVIA Mx HSB 
 					txtRX.Text = W_valRX_Threshold(Index + 2).ToString()
-				ElseIf CInt(cmbSeries.SelectedItem.Key) = 4 And optTX_1.Checked = True Then 'ZENTEVIA NEO Compact HSB 
+				ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT And optTX_1.Checked = True Then 'ZENTEVIA NEO Compact HSB 
 					txtRX.Text = W_valRX_Threshold(Index + 2).ToString()
 				Else
 					txtRX.Text = ""
@@ -307,43 +307,43 @@ Partial Public Class frmMicrowave
 			
 			' Each series key adds a WHERE clause ending in AND, which the band condition below
 			' completes.
-			If CInt(cmbSeries.SelectedItem.Key) = 0 Then
+			If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
 				'ZENTEVIA
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 1 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_PLUS Then
 				'ZENTEVIA+
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA+' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 2 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx Then
 				'ZENTEVIA Mx
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA Mx' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 3 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO Then
 				'ZENTEVIA NEO
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA NEO' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 4 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then
 				'ZENTEVIA NEO Compact
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA NEO Compact' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 5 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP Then
 				'ZENTEVIA NEO HP
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA NEO HP' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 6 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
 				'ZENTEVIA NEO HP AMR
 				strSQL = strSQL & " WHERE Series = 'ZENTEVIA NEO HP AMR' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 7 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then
 				'iZENTEVIA
 				strSQL = strSQL & " WHERE Series = 'iZENTEVIA' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 8 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then
 				'eZENTEVIA
 				strSQL = strSQL & " WHERE Series = 'eZENTEVIA' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 9 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_SX Then
 				strSQL = strSQL & " WHERE Series = 'iZENTEVIA SX' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 10 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_EX Then
 				strSQL = strSQL & " WHERE Series = 'iZENTEVIA EX' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 11 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_AX Then
 				strSQL = strSQL & " WHERE Series = 'iZENTEVIA AX' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 12 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_iX Then
 				'iZENTEVIA iX
 				strSQL = strSQL & " WHERE Series = 'iZENTEVIA iX' AND "
-			ElseIf CInt(cmbSeries.SelectedItem.Key) = 13 Then
+			ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_VR Then
 				strSQL = strSQL & " WHERE Series = 'iZENTEVIA VR' AND "
 			End If
 			'~~~~~Band

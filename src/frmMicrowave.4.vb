@@ -457,9 +457,9 @@ Partial Public Class frmMicrowave
 			' with no series selected, its Enabled state is left unchanged. This runs after the
 			' capacity text has been loaded, so the decision follows the stored capacity.
 			If Me.cmbSeries.SelectedIndex <> -1 Then
-				If CInt(Me.cmbSeries.SelectedItem.Key) = 0 Then
+				If CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
 					Me.optCrossPol_0.Enabled = False
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 6 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then 
 					' The capacity test uses plain string equality, so any other spelling or
 					' spacing of a CCDP entry disables the option.
 					If Me.cmbCapacity.Text = "7MHz CCDP" Or Me.cmbCapacity.Text = "14MHz CCDP" Or Me.cmbCapacity.Text = "28MHz CCDP" Or Me.cmbCapacity.Text = "40MHz CCDP" Or Me.cmbCapacity.Text = "56MHz CCDP" Then 
@@ -467,13 +467,13 @@ Partial Public Class frmMicrowave
 					Else 
 						Me.optCrossPol_0.Enabled = False
 					End If 
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 7 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then 
 					If Me.cmbCapacity.Text = "7MHz CCDP" Or Me.cmbCapacity.Text = "14MHz CCDP" Or Me.cmbCapacity.Text = "28MHz CCDP" Or Me.cmbCapacity.Text = "40MHz CCDP" Or Me.cmbCapacity.Text = "56MHz CCDP" Then 
 						Me.optCrossPol_0.Enabled = True
 					Else 
 						Me.optCrossPol_0.Enabled = False
 					End If 
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 8 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then 
 					Me.optCrossPol_0.Enabled = False
 				End If 
 			End If 
@@ -517,59 +517,59 @@ Partial Public Class frmMicrowave
 			' other key leaves every Enabled state as it was, and the checked state loaded above
 			' is not changed by disabling.
 			If Me.cmbSeries.SelectedIndex <> -1 Then
-				If CInt(Me.cmbSeries.SelectedItem.Key) = 0 Then 
+				If CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = False
 					Me.optTX_2.Enabled = False
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 1 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_PLUS Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 2 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = False
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 3 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 4 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = False
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 5 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 6 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 7 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 8 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = False
 					Me.optTX_2.Enabled = False
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 9 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_SX Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = False
 					Me.optTX_2.Enabled = False
-                ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 10 Then
+                ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_EX Then
                     Me.optTX_0.Enabled = True
                     Me.optTX_1.Enabled = False
                     Me.optTX_2.Enabled = False
-                ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 11 Then
+                ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_AX Then
                     Me.optTX_0.Enabled = True
                     Me.optTX_1.Enabled = False
                     Me.optTX_2.Enabled = False
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 12 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_iX Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True
-				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = 13 Then 
+				ElseIf CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_VR Then 
 					Me.optTX_0.Enabled = True
 					Me.optTX_1.Enabled = True
 					Me.optTX_2.Enabled = True

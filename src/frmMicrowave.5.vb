@@ -601,61 +601,61 @@ Partial Public Class frmMicrowave
 					' enable both and fall back to optTX_0 when neither is checked. Any other key
 					' leaves the options as they are.
 					If cmbSeries.SelectedIndex <> -1 Then
-						If CInt(cmbSeries.SelectedItem.Key) = 0 Then
+						If CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 1 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_PLUS Then
 							optTX_1.Enabled = True
 							optTX_2.Enabled = True
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 2 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx Then
 							optTX_1.Enabled = True
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 3 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 4 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 5 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 6 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 7 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA Then
 							optTX_1.Enabled = True
 							optTX_2.Enabled = True
 							If (Not (optTX_1.Checked) And Not (optTX_2.Checked)) Then
 								optTX_0.Checked = True
 							End If
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 8 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_eZENTEVIA Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 9 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_SX Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 10 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_EX Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 11 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_AX Then
 							optTX_0.Checked = True
 							optTX_1.Enabled = False
 							optTX_2.Enabled = False
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 12 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_iX Then
 							optTX_1.Enabled = True
 							optTX_2.Enabled = True
 							If (Not (optTX_1.Checked) And Not (optTX_2.Checked)) Then
 								optTX_0.Checked = True
 							End If
 							'Ver2.0 2012/03/xx Series.12 KIT240追加 START
-						ElseIf CInt(cmbSeries.SelectedItem.Key) = 13 Then
+						ElseIf CInt(cmbSeries.SelectedItem.Key) = E_SERIES.E_iZENTEVIA_VR Then
 							optTX_1.Enabled = True
 							optTX_2.Enabled = True
 							If (Not (optTX_1.Checked) And Not (optTX_2.Checked)) Then

@@ -292,73 +292,73 @@ Partial Public Class frmMicrowave
 
                 ' The three queries always get the same series filter. For a key outside 0 to 13,
                 ' no WHERE clause is added, and the lists hold the values of every series.
-                If intKey = 0 Then
+                If intKey = E_SERIES.E_ZENTEVIA Then
                     '   「ZENTEVIA」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA'"
-                ElseIf intKey = 1 Then
+                ElseIf intKey = E_SERIES.E_ZENTEVIA_PLUS Then
                     '   「ZENTEVIA+」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA+'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA+'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA+'"
-                ElseIf intKey = 2 Then
+                ElseIf intKey = E_SERIES.E_ZENTEVIA_Mx Then
                     '   「ZENTEVIA Mx」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA Mx'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA Mx'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA Mx'"
-                ElseIf intKey = 3 Then
+                ElseIf intKey = E_SERIES.E_ZENTEVIA_NEO Then
                     '   「ZENTEVIA NEO」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA NEO'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA NEO'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA NEO'"
-                ElseIf intKey = 4 Then
+                ElseIf intKey = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then
                     '   「ZENTEVIA NEO Compact」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA NEO Compact'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA NEO Compact'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA NEO Compact'"
-                ElseIf intKey = 5 Then
+                ElseIf intKey = E_SERIES.E_ZENTEVIA_NEO_HP Then
                     '   「ZENTEVIA NEO HP」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA NEO HP'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA NEO HP'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA NEO HP'"
-                ElseIf intKey = 6 Then
+                ElseIf intKey = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
                     '   「ZENTEVIA NEO HP AMR」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'ZENTEVIA NEO HP AMR'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'ZENTEVIA NEO HP AMR'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'ZENTEVIA NEO HP AMR'"
-                ElseIf intKey = 7 Then
+                ElseIf intKey = E_SERIES.E_iZENTEVIA Then
                     '   「iZENTEVIA」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'iZENTEVIA'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'iZENTEVIA'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'iZENTEVIA'"
-                ElseIf intKey = 8 Then
+                ElseIf intKey = E_SERIES.E_eZENTEVIA Then
                     '   「eZENTEVIA」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'eZENTEVIA'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'eZENTEVIA'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'eZENTEVIA'"
-                ElseIf intKey = 9 Then
+                ElseIf intKey = E_SERIES.E_iZENTEVIA_SX Then
                     '   「iZENTEVIA SX」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'iZENTEVIA SX'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'iZENTEVIA SX'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'iZENTEVIA SX'"
-                ElseIf intKey = 10 Then
+                ElseIf intKey = E_SERIES.E_iZENTEVIA_EX Then
                     '   「iZENTEVIA EX」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'iZENTEVIA EX'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'iZENTEVIA EX'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'iZENTEVIA EX'"
-                ElseIf intKey = 11 Then
+                ElseIf intKey = E_SERIES.E_iZENTEVIA_AX Then
                     '   「iZENTEVIA AX」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'iZENTEVIA AX'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'iZENTEVIA AX'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'iZENTEVIA AX'"
 
-                ElseIf intKey = 12 Then
+                ElseIf intKey = E_SERIES.E_iZENTEVIA_iX Then
                     '   「iZENTEVIA iX」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'iZENTEVIA iX'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'iZENTEVIA iX'"
                     strSQLx005 = strSQLx005 & " WHERE Series = 'iZENTEVIA iX'"
-                ElseIf intKey = 13 Then
+                ElseIf intKey = E_SERIES.E_iZENTEVIA_VR Then
                     '   「iZENTEVIA VR」の時
                     strSQLx003 = strSQLx003 & " WHERE Series = 'iZENTEVIA VR'"
                     strSQLx004 = strSQLx004 & " WHERE Series = 'iZENTEVIA VR'"
@@ -520,7 +520,7 @@ Partial Public Class frmMicrowave
                     ' Series 0 and 8 always force optCrossPol_1 and disable optCrossPol_0. Series
                     ' 6 and 7 decide by bandwidth. Any other series leaves both options as they
                     ' were.
-                    If CInt(Me.cmbSeries.SelectedItem.Key()) = 0 Then
+                    If CInt(Me.cmbSeries.SelectedItem.Key()) = E_SERIES.E_ZENTEVIA Then
                         ' ／ZENTEVIA
 
                         Me.optCrossPol_0.Enabled = False
@@ -528,7 +528,7 @@ Partial Public Class frmMicrowave
                         ' checked. Only then are txtCrossPol and ProobjXPDo refreshed.
                         Me.optCrossPol_1.Checked = True
 
-                    ElseIf CInt(Me.cmbSeries.SelectedItem.Key()) = 6 Then
+                    ElseIf CInt(Me.cmbSeries.SelectedItem.Key()) = E_SERIES.E_ZENTEVIA_NEO_HP_AMR Then
                         ' ／ZENTEVIA NEO HP AMR
 
                         If Me.cmbCapacity.Text = "7MHz CCDP" Or Me.cmbCapacity.Text = "14MHz CCDP" Or Me.cmbCapacity.Text = "28MHz CCDP" Or _
@@ -544,7 +544,7 @@ Partial Public Class frmMicrowave
 
                         End If
 
-                    ElseIf CInt(Me.cmbSeries.SelectedItem.Key()) = 7 Then
+                    ElseIf CInt(Me.cmbSeries.SelectedItem.Key()) = E_SERIES.E_iZENTEVIA Then
                         ' ／iZENTEVIA
 
                         If Me.cmbCapacity.Text = "7MHz CCDP" Or Me.cmbCapacity.Text = "14MHz CCDP" Or Me.cmbCapacity.Text = "28MHz CCDP" Or _
@@ -560,7 +560,7 @@ Partial Public Class frmMicrowave
 
                         End If
 
-                    ElseIf CInt(Me.cmbSeries.SelectedItem.Key()) = 8 Then
+                    ElseIf CInt(Me.cmbSeries.SelectedItem.Key()) = E_SERIES.E_eZENTEVIA Then
                         ' ／eZENTEVIA Ver1.1
 
                         Me.optCrossPol_0.Enabled = False

@@ -784,7 +784,7 @@ Partial Public Class frmMicrowave
 			
 			If Common.IsBlank(W_valTX_Power(Index)) = False Then
 				Me.txtTX.Text = W_valTX_Power(Index).ToString()
-				If CInt(Me.cmbSeries.SelectedItem.Key) = 2 Or CInt(Me.cmbSeries.SelectedItem.Key) = 4 Then
+				If CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_Mx Or CInt(Me.cmbSeries.SelectedItem.Key) = E_SERIES.E_ZENTEVIA_NEO_COMPACT Then
 					If Me.optRX_0.Checked = True And Index = 0 And (Common.IsBlank(W_valRX_Threshold(0)) = False) Then
 						Me.txtRX.Text = W_valRX_Threshold(0).ToString()
 					ElseIf Me.optRX_1.Checked = True And Index = 0 And (Common.IsBlank(W_valRX_Threshold(1)) = False) Then 
