@@ -75,7 +75,7 @@ Partial Public Class frmMicrowave
 					' With flag "T+" the record is saved first. A negative result stops the move,
 					' so the form keeps its current content.
 					If Me.lblFlag.Text = "T+" Then
-						intRet = BrineDor.ZenteviaCommon.GLB_Data_Save(Me, 0, 3)
+						intRet = BrineDor.ZenteviaCommon.GLB_Data_Save(Me, 0, ePreservationBasis.NewPath)
 						If intRet < 0 Then
 							Exit Sub
 						End If
@@ -152,7 +152,7 @@ Partial Public Class frmMicrowave
 					End If
 
 					If Me.lblFlag.Text = "T+" Then
-						intRet = BrineDor.ZenteviaCommon.GLB_Data_Save(Me, 0, 2)
+						intRet = BrineDor.ZenteviaCommon.GLB_Data_Save(Me, 0, ePreservationBasis.PreviousRecord)
 						If intRet < 0 Then
 							Exit Sub
 						End If
@@ -202,7 +202,7 @@ Partial Public Class frmMicrowave
 					End If
 
 					If Me.lblFlag.Text = "T+" Then
-						intRet = BrineDor.ZenteviaCommon.GLB_Data_Save(Me, 0, 1)
+						intRet = BrineDor.ZenteviaCommon.GLB_Data_Save(Me, 0, ePreservationBasis.LaterRecords)
 						If intRet < 0 Then
 							Exit Sub
 						End If

@@ -364,7 +364,7 @@ Partial Public Class frmMicrowave
 				If lblFlag.Text = "T+" Then
 					' A negative result from GLB_Data_Save stops the switch, and the combo is set
 					' back to the path being edited.
-					If (ZenteviaCommon.GLB_Data_Save(Me, 0, 4) < 0) Then
+					If (ZenteviaCommon.GLB_Data_Save(Me, 0, ePreservationBasis.SelectingPath) < 0) Then
 						cmdPath_LISTTEXT_CHANGE()
 						Exit Sub
 					End If
