@@ -107,7 +107,7 @@ Partial Public Class frmMicrowave
 
                 ' The current modulation is kept as text because clearing the selection and data
                 ' source below loses it.
-                strModItem = CType(cmbModulation.Text, String)
+                strModItem = cmbModulation.Text
                 ' Changing SelectedIndex raises cmbModulation_SelectedIndexChanged, so the
                 ' dependent values may be recalculated during the reload as well.
                 cmbModulation.SelectedIndex = -1

@@ -68,7 +68,7 @@ Partial Public Class frmMicrowave
 						' GetDelimitationMark and GetDecimalMark. The other type always shows two
 						' decimals with a comma separator. For example, 12345.678 gives
 						' "12,345.68".
-						txtLength.Text = CStr(VB6.Format(dblLength, "###" & GetDelimitationMark & "###0" & GetDecimalMark & "0"))
+						txtLength.Text = VB6.Format(dblLength, "###" & GetDelimitationMark & "###0" & GetDecimalMark & "0")
 					Else 
 						txtLength.Text = VB6.Format(dblLength, "###,###0.00")
 					End If 
@@ -96,7 +96,7 @@ Partial Public Class frmMicrowave
 				dblLength = pdblPath_Length(ProstrLatitude_A, ProstrLatitude_B, ProstrLongitude_A, ProstrLongitude_B)
 				If dblLength >= 0 Then
 					If ProstrFormatType = "0" Then 
-						txtLength.Text = CStr(VB6.Format(dblLength, "###" & GetDelimitationMark & "###0" & GetDecimalMark & "0"))
+						txtLength.Text = VB6.Format(dblLength, "###" & GetDelimitationMark & "###0" & GetDecimalMark & "0")
 					Else 
 						txtLength.Text = VB6.Format(dblLength, "###,###0.00")
 					End If 
@@ -389,7 +389,7 @@ Partial Public Class frmMicrowave
 				dblLength = pdblPath_Length(ProstrLatitude_A, ProstrLatitude_B, ProstrLongitude_A, ProstrLongitude_B)
 				If dblLength >= 0 Then
 					If ProstrFormatType = "0" Then 
-						txtLength.Text = CStr(VB6.Format(dblLength, "###" & GetDelimitationMark & "###0" & GetDecimalMark & "0"))
+						txtLength.Text = VB6.Format(dblLength, "###" & GetDelimitationMark & "###0" & GetDecimalMark & "0")
 					Else 
 						txtLength.Text = VB6.Format(dblLength, "###,###0.00")
 					End If 
