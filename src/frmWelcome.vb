@@ -166,7 +166,6 @@ Partial Public Class frmWelcome
 	''' </summary>
 	Private Sub OpenFormMicrowava()
 		Dim wkFrmMicrowave As New frmMicrowave()
-		wkFrmMicrowave = New frmMicrowave
 		wkFrmMicrowave.ProobjWelcomeForm = Me
 
 		wkFrmMicrowave.Show()
