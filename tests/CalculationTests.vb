@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>The link calculation of the main window, as a user fills it in.</summary>
 Public Class CalculationTests
     Implements IDisposable
@@ -86,14 +84,9 @@ Public Class CalculationTests
     <Fact>
     Public Sub BandChange_OffersTheModulationsOfTheBandwidthKept()
         TestSetup.Start()
-        Dim strMaster As String = "Data Source=" & IO.Path.Combine(Common.GetAppPath(), ZenteviaCommon.ProstrMasterDatabaseFile)
+        Dim strMaster As String = IO.Path.Combine(Common.GetAppPath(), ZenteviaCommon.ProstrMasterDatabaseFile)
         ' 18GHz offers 64QAM in 28MHz only.
-        Using con As New SqliteConnection(strMaster)
-            con.Open()
-            Using cmd As New SqliteCommand("INSERT INTO SYSTEM (Series, Freq_Band, BandWidth, Modulation, BandWidth_Sort, Modulation_Sort) VALUES ('iZENTEVIA', '18GHz', '28MHz', '64QAM', 3, 4)", con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        ExecuteSql(strMaster, "INSERT INTO SYSTEM (Series, Freq_Band, BandWidth, Modulation, BandWidth_Sort, Modulation_Sort) VALUES ('iZENTEVIA', '18GHz', '28MHz', '64QAM', 3, 4)")
         Try
             Dim frm As frmMicrowave = OpenMainWindow(Nothing)
             FillLink(frm, "14MHz")
@@ -101,12 +94,7 @@ Public Class CalculationTests
             Assert.Equal("14MHz", frm.cmbCapacity.Text)
             Assert.Equal({"QPSK", "16QAM", "32QAM"}, frm.cmbModulation.Items.Cast(Of Object).Select(Function(o) o.ToString()))
         Finally
-            Using con As New SqliteConnection(strMaster)
-                con.Open()
-                Using cmd As New SqliteCommand("DELETE FROM SYSTEM WHERE Modulation = '64QAM'", con)
-                    cmd.ExecuteNonQuery()
-                End Using
-            End Using
+            ExecuteSql(strMaster, "DELETE FROM SYSTEM WHERE Modulation = '64QAM'")
         End Try
     End Sub
 

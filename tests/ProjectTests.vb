@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>Opening a saved project from the Welcome window, moving between its paths, removing one, closing.</summary>
 Public Class ProjectTests
     Implements IDisposable
@@ -74,12 +72,7 @@ Public Class ProjectTests
     <Fact>
     Public Sub OlderProjectFile_GetsTotalAnnual3()
         Dim strFile As String = SaveTests.NewProjectFile()
-        Using con As New SqliteConnection("Data Source=" & strFile)
-            con.Open()
-            Using cmd As New SqliteCommand("ALTER TABLE T_PATH DROP COLUMN TOTAL_Annual_3; ALTER TABLE W_PRINT3 DROP COLUMN ""3_TOTAL_Annual_3""", con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        ExecuteSql(strFile, "ALTER TABLE T_PATH DROP COLUMN TOTAL_Annual_3; ALTER TABLE W_PRINT3 DROP COLUMN ""3_TOTAL_Annual_3""")
         OpenMainWindow(strFile)
         Assert.Empty(SaveTests.Rows(strFile, "SELECT TOTAL_Annual_3 FROM T_PATH"))
     End Sub

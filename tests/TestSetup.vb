@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Mono.Data.Sqlite
 Imports System.Collections.Generic
 
 ''' <summary>
@@ -56,6 +57,16 @@ Public Module TestSetup
         Dim objMethod As MethodInfo = objTarget.GetType().GetMethod(strName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, types, Nothing)
         Return objMethod.Invoke(objTarget, args)
     End Function
+
+    ''' <summary>Runs SQL on a database file directly, past the program, to set up its data.</summary>
+    Public Sub ExecuteSql(ByVal strFile As String, ByVal strSql As String)
+        Using con As New SqliteConnection("Data Source=" & strFile)
+            con.Open()
+            Using cmd As New SqliteCommand(strSql, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 
     ''' <summary>Selects the item whose text is strText, as a user picks it from the list.</summary>
     Public Sub Pick(ByVal objCombo As ComboBox, ByVal strText As String)
