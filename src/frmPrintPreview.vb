@@ -82,7 +82,7 @@ Public Class frmPrintPreview
         Try
 
             ' 初期位置
-            varItem = Nothing
+            varItem = {}
 
             ' Centres the form on the full bounds of the primary screen.
             Me.Top = ((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2)

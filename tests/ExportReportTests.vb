@@ -61,6 +61,19 @@ Public Class ExportReportTests
         Assert.DoesNotContain("CHARLIE", strText)
         Assert.Contains("B_Mult_ITU_Worst_2: 104" & Environment.NewLine, strText)
     End Sub
+    <Fact>
+    Public Sub ReportPreview_OfTheOnlyPathWithItsStationsCleared_ListsNothing()
+        Dim strFile As String = ProjectTests.ProjectWithThreePaths()
+        TestSetup.ExecuteSql(strFile, "DELETE FROM T_PATH WHERE Path_No <> 1")
+        Dim frm As frmMicrowave = OpenMainWindow(strFile)
+        frm.txtStation_0.Text = "" : frm.txtStation_1.Text = ""
+        Using answers As New MessageBoxAnswers()
+            Dim objPrint As frmPrintPreview = OpenFrom(Of frmPrintPreview)(frm)
+            Assert.Empty(answers.Texts)
+            Assert.False(objPrint.cmdButton_0.Enabled)
+        End Using
+    End Sub
+
     ''' <summary>Selected paths fill W_PRINT1 to W_PRINT5 in turn, five to a row.</summary>
     <Fact>
     Public Sub ReportSlots_FiveTablesToARow()
