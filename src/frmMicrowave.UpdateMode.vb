@@ -208,16 +208,16 @@ Partial Public Class frmMicrowave
             Me.optLength_0.Checked = False
             Me.optLength_1.Checked = False
 
-            ' Coordinates is parsed without the blank check the other option fields get, so the
-            ' column must hold an integer. A Null reaches Integer.Parse as an empty string and
-            ' throws, which ends the load in the Catch. Values other than 0 and 1 leave both
-            ' options unchecked because of the reset just above.
-            Select Case Integer.Parse(objRec.Fields("Coordinates").Value.ToString())
-                Case 0
-                    Me.optLength_0.Checked = True
-                Case 1
-                    Me.optLength_1.Checked = True
-            End Select
+            ' A blank Coordinates, which the save writes when neither option is checked, and values
+            ' other than 0 and 1 leave both options unchecked because of the reset just above.
+            If Common.IsBlank(objRec.Fields("Coordinates").Value) = False Then
+                Select Case Integer.Parse(objRec.Fields("Coordinates").Value.ToString())
+                    Case 0
+                        Me.optLength_0.Checked = True
+                    Case 1
+                        Me.optLength_1.Checked = True
+                End Select
+            End If
 
 			If Common.IsBlank(objRec.Fields("Longitude_Direction_A").Value) Then
 				' A blank direction falls back to the first list entry rather than to no

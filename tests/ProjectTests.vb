@@ -58,6 +58,19 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub PathSavedWithNoPathLengthOption_Opens()
+        Dim strFile As String = ProjectWithThreePaths()
+        TestSetup.ExecuteSql(strFile, "UPDATE T_PATH SET Coordinates = NULL WHERE Path_No = 2")
+        Dim frm As frmMicrowave = OpenMainWindow(strFile)
+        Using answers As New MessageBoxAnswers()
+            frm.cmdButton_5.PerformClick()
+            Assert.Empty(answers.Texts)
+        End Using
+        Assert.Equal("iZENTEVIA", frm.cmbSeries.Text)
+        Assert.False(frm.optLength_0.Checked OrElse frm.optLength_1.Checked)
+    End Sub
+
+    <Fact>
     Public Sub MoveWithUnsavedChanges_AsksToSaveFirst()
         Dim frm As frmMicrowave = OpenMainWindow(ProjectWithThreePaths())
         frm.txtStation_1.Text = "ZULU"
