@@ -1890,14 +1890,14 @@ SAVEDEFAULTDIRECTORYCREATE:
                     ' The extension check is case-sensitive under the default Option Compare
                     ' Binary.
                     If (Right(fstrRet, Len(fstrDataFileExtension)) <> fstrDataFileExtension) Then fstrRet = fstrRet & fstrDataFileExtension
-                    fstrProjectFile = fstrRet
                     '＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊＊
 
 
                     strCopyFile = IIf(Right(GetAppPath(), 1) = fstrPathSign, GetAppPath() & fstrBaseDatabaseFile, GetAppPath() & fstrPathSign & fstrBaseDatabaseFile).ToString
 
                     'ベースデータベースファイルコピー
-                    FileCopy(strCopyFile, fstrProjectFile)
+                    FileCopy(strCopyFile, fstrRet)
+                    fstrProjectFile = fstrRet
 
                     '新規ベースプロジェクトを作成
                     lngPathNo = 0

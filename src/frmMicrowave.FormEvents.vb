@@ -151,15 +151,15 @@ Partial Public Class frmMicrowave
 						End If
 						
 						'----------------------------
+						'ファイル退避及びテンプレートDBコピー
+						'----------------------------
+						strBaseDBFile = IIf(Strings.Right(Common.GetAppPath(), 1) = ZenteviaCommon.ProstrPathSign, Common.GetAppPath() & ZenteviaCommon.ProstrBaseDatabaseFile, Common.GetAppPath() & ZenteviaCommon.ProstrPathSign & ZenteviaCommon.ProstrBaseDatabaseFile).ToString
+						FileCopy(strBaseDBFile, ZenteviaCommon.ProstrRet)
+						'----------------------------
 						'制御変数設定
 						'----------------------------
 						ZenteviaCommon.ProstrProjectFile = ZenteviaCommon.ProstrRet
 						'----------------------------
-						'----------------------------
-						'ファイル退避及びテンプレートDBコピー
-						'----------------------------
-						strBaseDBFile = IIf(Strings.Right(Common.GetAppPath(), 1) = ZenteviaCommon.ProstrPathSign, Common.GetAppPath() & ZenteviaCommon.ProstrBaseDatabaseFile, Common.GetAppPath() & ZenteviaCommon.ProstrPathSign & ZenteviaCommon.ProstrBaseDatabaseFile).ToString
-						FileCopy(strBaseDBFile, ZenteviaCommon.ProstrProjectFile)
 						'----------------------------
 						blnFileSave = True
 						'----------------------------
@@ -286,17 +286,21 @@ Partial Public Class frmMicrowave
 			fobjWelcomeForm.Show()
 			
 		Catch ex As OriginalException
-			' After an exception the close is not cancelled and the welcome form is not shown
-			' again. The DAO references are only released here, not closed.
+			' After an exception the error is shown and the close is cancelled, so the data stays
+			' on screen. The DAO references are only released here, not closed.
 			objRS = Nothing
 			objQD = Nothing
 			objDB = Nothing
+			MsgBox(ex.Message, MsgBoxStyle.Critical, ZenteviaCommon.ProstrDialogTitleSystemError)
 			LogCommon.WriteErrLog(fstrMyClassName, "frmMicrowave_Closing", ex.Message, ex)
+			eventArgs.Cancel = True
 		Catch ex As Exception
 			objRS = Nothing
 			objQD = Nothing
 			objDB = Nothing
+			MsgBox(ex.Message, MsgBoxStyle.Critical, ZenteviaCommon.ProstrDialogTitleSystemError)
 			LogCommon.WriteErrLog(fstrMyClassName, "frmMicrowave_Closing", ex.Message, ex)
+			eventArgs.Cancel = True
 		End Try
 		
 	End Sub

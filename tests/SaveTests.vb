@@ -54,6 +54,35 @@ Public Class SaveTests
         Assert.Equal({"Coast"}, Rows(ZenteviaCommon.ProstrProjectFile, "SELECT Project_Name FROM T_PROJECT"))
         Assert.Equal(2, frm.cmbPath.Items.Count)
     End Sub
+    ''' <summary>A first save, by Data Save or on Close, that cannot copy the base database keeps the data for a second try.</summary>
+    <Fact>
+    Public Sub FirstSaveWithoutTheBaseDatabase_KeepsTheDataForASecondTry()
+        Dim frm As frmMicrowave = OpenMainWindow(Nothing)
+        Dim objWelcome As frmWelcome = frm.ProobjWelcomeForm
+        Dim strBase As String = Path.Combine(Common.GetAppPath(), ZenteviaCommon.ProstrBaseDatabaseFile)
+        Dim strFile As String = Path.Combine(Common.GetAppPath(), "PROJECT DATA", Guid.NewGuid().ToString("N"))
+        frm.txtProjectName.Text = "Coast"
+        frm.txtStation_0.Text = "ALPHA" : frm.txtStation_1.Text = "BRAVO"
+        Pick(frm.cmbSeries, "iZENTEVIA")
+        File.Move(strBase, strBase & ".away")
+        Try
+            Using answers As New MessageBoxAnswers(DialogResult.Yes, strFile, DialogResult.OK, DialogResult.Yes, strFile, DialogResult.OK)
+                frm.cmdButton_3.PerformClick()
+                frm.cmdButton_9.PerformClick()
+                Assert.Equal(4, answers.Texts.Count)
+            End Using
+        Finally
+            File.Move(strBase & ".away", strBase)
+        End Try
+        Assert.True(frm.Visible)
+        Assert.Equal("", ZenteviaCommon.ProstrProjectFile)
+        Using answers As New MessageBoxAnswers(DialogResult.Yes, strFile)
+            frm.cmdButton_9.PerformClick()
+        End Using
+        Assert.True(objWelcome.Visible)
+        Assert.Equal({"ALPHA-BRAVO"}, Rows(strFile & ".NPC", "SELECT StationA & '-' & StationB FROM T_PATH"))
+    End Sub
+
     <Fact>
     Public Sub SaveOfAStationPairAlreadySaved_AsksToOverwriteThatPath()
         Dim frm As frmMicrowave = OpenMainWindow(ProjectTests.ProjectWithThreePaths())
